@@ -14,6 +14,7 @@ Public Class general
 
     'Informacion Webs
     Public Shared s_actualizacion As String = "http://www.vendor.example/versions/tvshoworganizer.html"
+    Public Shared webChangeLog As String = "http://www.vendor.example/changelogs/tvshoworganizer.html"
 
     'Constantes
     Public Shared ReadOnly d_programa As String = My.Application.Info.DirectoryPath & "\" 'directorio en donde se ejecuta el programa

@@ -50,7 +50,8 @@ Public Class license
     End Sub
 
     Private Sub tcontrol_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcontrol.Tick
-        If licencia.StatusText.StartsWith("http://") Then
+        ' Mono's WebBrowser has no engine and gives Nothing for StatusText; & makes it "".
+        If (licencia.StatusText & "").StartsWith("http://") Then
             LAST_URL = licencia.StatusText
         End If
     End Sub
