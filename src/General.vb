@@ -214,6 +214,8 @@ Public Class general
         id = getId(id, 7)
         Dim f As String = d_series & getFolderSerie(id, tit) & "\main_picture.jpg"
         crearDirs()
+        ' Mono's DownloadFile, unlike .NET's, does not create the show's folder.
+        My.Computer.FileSystem.CreateDirectory(Path.GetDirectoryName(f))
         Try
             ' No credentials, no progress UI, the shared timeout, and overwrite of an existing
             ' file.

@@ -191,7 +191,7 @@ Public Class downloader
                 End Try
 
                 If My.Computer.FileSystem.FileExists(ACT_IMG) Then 'sabes que siempre tratara de descargar la imagen BB
-                    preview.Load(ACT_IMG)
+                    preview.Load(IO.Path.GetFullPath(ACT_IMG))
                 End If
                 '-----------------------------------------------------------------end of: download image for actor
 
@@ -242,7 +242,7 @@ Public Class downloader
 
             Dim pp As String = general.descargarImagen(poster, nombre_poster)
             If My.Computer.FileSystem.FileExists(pp) Then
-                preview.Load(pp)
+                preview.Load(IO.Path.GetFullPath(pp))
             End If
 
 eval_posters:
@@ -286,7 +286,7 @@ eval_posters:
 
             Dim BB_ As String = general.descargarImagen(banner, nombre_banner)
             If My.Computer.FileSystem.FileExists(BB_) Then
-                preview.Load(BB_)
+                preview.Load(IO.Path.GetFullPath(BB_))
             End If
 
 eval_banners:
@@ -340,7 +340,7 @@ eval_banners:
 
             Dim FA_ As String = general.descargarImagen(FA, nombre_fa)
             If My.Computer.FileSystem.FileExists(FA_) Then
-                preview.Load(FA_)
+                preview.Load(IO.Path.GetFullPath(FA_))
             End If
 
 eval_fanart:

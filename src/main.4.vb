@@ -107,7 +107,7 @@ Partial Public Class main
             Else
                 sobrescribe = False
             End If
-            td = getDatos(titulo, id, enlace)
+            td = getDatos(titulo, lista_series.Item(cgenero.Index, ROWSERIE).Value, enlace)
             Try
                 Dim hay_banners As Boolean = False
                 Dim hay_fanart As Boolean = False

@@ -515,7 +515,8 @@ Partial Public Class main
                     barra_estado_main.Value = 3
                     Application.DoEvents()
                     ' getDirSerie is expected to end with a path separator.
-                    Dim picture_path As String = getDirSerie() & "main_picture.jpg"
+                    ' GetFullPath gives GDI+ the path in the form the file calls resolve.
+                    Dim picture_path As String = IO.Path.GetFullPath(getDirSerie() & "main_picture.jpg")
                     last_main_picture = picture_path
 
                     tpSYNOPSIS.BackgroundImageLayout = ImageLayout.None

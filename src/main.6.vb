@@ -166,8 +166,7 @@ Partial Public Class main
         Dim listado_roles As String = lista_actores1(cactors1role.Index, ROWACTOR1).Value.ToString.Replace(", ", ",")
         Dim series() As String = listado_series.Split(",")
         Dim roles() As String = listado_roles.Split(",")
-        ' Paths are lowercased, which makes the ".jpg" tests elsewhere match ".JPG" too.
-        Dim paquete_imagenes() As String = lista_actores1(cactors1image.Index, ROWACTOR1).Value.ToString.ToLower.Split("·"c)
+        Dim paquete_imagenes() As String = lista_actores1(cactors1image.Index, ROWACTOR1).Value.ToString.Split("·"c)
         If series.Length > 0 And series.Length = roles.Length And paquete_imagenes.Length > 0 Then
             Dim detalles As New visor_actores(nombre_actor, series, roles, paquete_imagenes)
             detalles.ShowDialog()
@@ -178,7 +177,7 @@ Partial Public Class main
         panelConfigOFF()
         If ROWACTOR2 = -1 Then Exit Sub
         Try
-            Dim imagen As String = lista_actores2(cactors2image.Index, ROWACTOR2).Value.ToString.ToLower
+            Dim imagen As String = lista_actores2(cactors2image.Index, ROWACTOR2).Value.ToString
             Dim nombre_actor As String = lista_actores2(cactors2name.Index, ROWACTOR2).Value
             Dim role As String = lista_actores2(cactors2role.Index, ROWACTOR2).Value
             Dim serie As String = Me.CURRENT_SHOW
@@ -186,10 +185,10 @@ Partial Public Class main
             ' split into several entries.
             Dim series() As String = serie.Split(",")
             Dim roles() As String = role.Split(",")
-            Dim paquete_imagenes() As String = lista_actores2(cactors2image.Index, ROWACTOR2).Value.ToString.ToLower.Split("·"c)
+            Dim paquete_imagenes() As String = lista_actores2(cactors2image.Index, ROWACTOR2).Value.ToString.Split("·"c)
             ' The viewer opens only when the actor's image exists and its path contains ".jpg".
             ' Any error is swallowed.
-            If My.Computer.FileSystem.FileExists(imagen) And imagen.Contains(".jpg") Then
+            If My.Computer.FileSystem.FileExists(imagen) And imagen.ToLower.Contains(".jpg") Then
                 Dim detalles As New visor_actores(nombre_actor, series, roles, paquete_imagenes)
                 detalles.ShowDialog()
             End If
@@ -453,17 +452,17 @@ Partial Public Class main
                 Exit Sub
             End If
             'cargamos los datos del actor que se ha seleccionado
-            Dim paquete_imagenes() As String = lista_actores1(cactors1image.Index, ROWACTOR1).Value.ToString.ToLower.Split("·"c)
+            Dim paquete_imagenes() As String = lista_actores1(cactors1image.Index, ROWACTOR1).Value.ToString.Split("·"c)
             ' Only the first image of the "·" list is previewed, for example "a.jpg·b.jpg" shows
             ' a.jpg.
             Dim path_imagen As String = paquete_imagenes(0)
 
             ' Any missing file, other extension or load error falls back to the placeholder in
             ' borrarPreviewActor.
-            If My.Computer.FileSystem.FileExists(path_imagen) And path_imagen.Contains(".jpg") Then
+            If My.Computer.FileSystem.FileExists(path_imagen) And path_imagen.ToLower.Contains(".jpg") Then
                 Dim iFoto As New PictureBox
                 Dim imagen As New PictureBox
-                iFoto.Load(path_imagen)
+                iFoto.Load(IO.Path.GetFullPath(path_imagen))
                 actor_preview1.BackgroundImage = iFoto.Image
                 actor_preview2.BackgroundImage = iFoto.Image
                 If actor_preview1.BackgroundImageLayout <> ImageLayout.Stretch Then actor_preview1.BackgroundImageLayout = ImageLayout.Stretch
@@ -484,12 +483,12 @@ Partial Public Class main
                 Exit Sub
             End If
             'cargamos los datos del actor que se ha seleccionado
-            Dim paquete_imagenes As String = lista_actores2(cactors2image.Index, ROWACTOR2).Value.ToString.ToLower
+            Dim paquete_imagenes As String = lista_actores2(cactors2image.Index, ROWACTOR2).Value.ToString
             ' In lista_actores2 the image cell holds a single path, not a "·" list.
-            If My.Computer.FileSystem.FileExists(paquete_imagenes) And paquete_imagenes.Contains(".jpg") Then
+            If My.Computer.FileSystem.FileExists(paquete_imagenes) And paquete_imagenes.ToLower.Contains(".jpg") Then
                 Dim iFoto As New PictureBox
                 Dim imagen As New PictureBox
-                iFoto.Load(paquete_imagenes)
+                iFoto.Load(IO.Path.GetFullPath(paquete_imagenes))
                 actor_preview1.BackgroundImage = iFoto.Image
                 actor_preview2.BackgroundImage = iFoto.Image
                 If actor_preview1.BackgroundImageLayout <> ImageLayout.Stretch Then actor_preview1.BackgroundImageLayout = ImageLayout.Stretch
@@ -570,7 +569,7 @@ Partial Public Class main
                     ' default.ini holds only a file name, read relative to the show's posters\
                     ' folder. A poster stays the default only while a file with that name sits
                     ' there.
-                    ruta_foto = ruta_serie & "posters\" & ruta_foto
+                    ruta_foto = IO.Path.GetFullPath(ruta_serie & "posters\" & ruta_foto)
                     If My.Computer.FileSystem.FileExists(ruta_foto) = False Then ruta_foto = ""
                 Catch ex As Exception
                     ruta_foto = ""

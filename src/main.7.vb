@@ -581,6 +581,10 @@ Partial Public Class main
         Estilo_Negativo.SelectionBackColor = actBack
         Estilo_Negativo.SelectionForeColor = SelColor
 
+        ' Mono, unlike .NET, draws no text in a style without a font: both keep the designer's font.
+        Estilo_Positivo.Font = Me.lista_series.DefaultCellStyle.Font
+        Estilo_Negativo.Font = Estilo_Positivo.Font
+
         Me.lista_series.DefaultCellStyle = Estilo_Positivo
         Me.lista_actores1.DefaultCellStyle = Estilo_Positivo
         Me.lista_temporadas.DefaultCellStyle = Estilo_Positivo

@@ -93,7 +93,7 @@ Partial Public Class visor_actores
             ' Only .jpg files are shown; otherwise the previous picture stays.
             If My.Computer.FileSystem.FileExists(path) And path.ToLower.Contains(".jpg") Then
                 Dim temporal As New PictureBox
-                temporal.Load(path)
+                temporal.Load(IO.Path.GetFullPath(path))
                 imagen.BackgroundImage = temporal.Image
                 imagen.BackgroundImageLayout = ImageLayout.Stretch
             End If

@@ -47,7 +47,7 @@ Public Class visor_imagenes
             ' CURRENT_PATH & "pic.jpg".
             Dim f_directorioImagen As String = CURRENT_PATH & images.Text.Replace(CURRENT_HEADER, "") & ".jpg"
             header2.Text = images.Text
-            If My.Computer.FileSystem.FileExists(f_directorioImagen) Then main_imagen.Load(f_directorioImagen)
+            If My.Computer.FileSystem.FileExists(f_directorioImagen) Then main_imagen.Load(IO.Path.GetFullPath(f_directorioImagen))
         Catch ex As Exception
             Dim defaultI2 As New PictureBox
             main_imagen.Image = defaultI2.Image
