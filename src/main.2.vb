@@ -218,22 +218,26 @@ Partial Public Class main
         ' Without acceptance no thread is started and no data is loaded. The program exits at
         ' once.
         If LICENCIA_ACEPTADA Then
+            tcontrol.Enabled = True
+            ' Settings must be loaded before cargarDatos, which reads OPTION_AUTOLOAD_FIRSTSHOW,
+            ' and before the update check, which runs only when its option is on.
+            cargarConfiguracion()
             ' A failure creating or starting the updater thread is ignored, so loading continues
             ' without it.
-            Try
-                Me.inicializar_threads()
-                Me.thread_updater.Start()
-            Catch ex As Exception
+            If panelCFG.OPTION_AUTOUPDATE.Checked Then
+                Try
+                    Me.inicializar_threads()
+                    Me.thread_updater.Start()
+                Catch ex As Exception
 
-            End Try
-            tcontrol.Enabled = True
-            ' Settings must be loaded before cargarDatos, which reads OPTION_AUTOLOAD_FIRSTSHOW.
-            cargarConfiguracion()
+                End Try
+            End If
             inicializarIndices()
             cargar_estilos()
             Me.cargarDatos()
             ' Set only after the first full load has finished.
             PROGRAMA_CARGA_INICIAL = True
+            evalChangeLog()
         Else
             Me.salir()
         End If

@@ -8,12 +8,11 @@ Imports System.Threading
 Imports System.Linq
 
 Public Module Servidor
-    Private paginas As Paginas
+    Private archivo As String
 
     Public Sub Main(ByVal args As String())
         Dim puerto As Integer = If(args.Length > 0, CInt(args(0)), 8642)
-        Dim archivo As String = If(args.Length > 1, args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "shows.txt"))
-        paginas = New Paginas(Datos.Leer(archivo))
+        archivo = If(args.Length > 1, args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "shows.txt"))
         Dim escucha As New TcpListener(IPAddress.Loopback, puerto)
         escucha.Start()
         Console.WriteLine("Web stand-in listening on 127.0.0.1:" & puerto)
@@ -37,7 +36,8 @@ Public Module Servidor
                 Dim destino As String = peticion.Split(" "c)(1)
                 If destino.StartsWith("/") Then destino = "http://" & host & destino
                 Dim tipo As String = ""
-                Dim cuerpo As Byte() = paginas.Responder(New Uri(destino), tipo)
+                ' The data file is read again for every request, so a change to it shows at once.
+                Dim cuerpo As Byte() = New Paginas(Datos.Leer(archivo)).Responder(New Uri(destino), tipo)
                 Dim estado As String = "200 OK"
                 If cuerpo Is Nothing Then
                     estado = "404 Not Found"

@@ -1,0 +1,87 @@
+' Start of the program: licence agreement, splash, main window and the parts joined to the start.
+<Collection("Programa")>
+Public Class Inicio
+    Public Sub New()
+        IniciarServidor()
+        VaciarPrograma()
+    End Sub
+
+    <Fact>
+    Public Sub PrimerInicioAceptaLicenciaYListaLasSeriesOrdenadas()
+        If File.Exists(general.f_licencia) Then File.Delete(general.f_licencia)
+        CrearSerie("123", "Zeta Show", "Comedy", "Zeta synopsis.")
+        CrearSerie("124", "Alpha Show", "Drama", "Alpha synopsis.")
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            Assert.Equal({"license", "logo"}, g.Ventanas.Take(2).ToArray())
+            Assert.True(File.Exists(general.f_licencia))
+            Assert.Equal(2, m.lista_series.Rows.Count)
+            Assert.Equal("Alpha Show", m.lista_series.Item(m.ctitulo.Index, 0).Value)
+            Assert.Equal("Zeta Show", m.lista_series.Item(m.ctitulo.Index, 1).Value)
+            Assert.Contains("Alpha Show", m.HEADER_SHOW.Text)
+            Assert.Equal("Alpha synopsis ", m.sinopsis.Text)
+            CerrarPrograma(m)
+        End Using
+        ' A second start goes straight to the splash.
+        Using g As New Guion
+            CerrarPrograma(AbrirPrograma(g))
+            Assert.Equal("logo", g.Ventanas(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LicenciaSoloSeAceptaTrasElegirAceptarYRechazarlaNoLaGuarda()
+        Dim l As New license
+        l.Show()
+        Assert.False(l.btn1.Enabled)
+        l.RadioButton1.Checked = True
+        Assert.True(l.btn1.Enabled)
+        l.RadioButton2.Checked = True
+        Assert.False(l.btn1.Enabled)
+        Pulsar(l.btn2)
+        Assert.Equal(DialogResult.Cancel, l.DialogResult)
+        l.Dispose()
+
+        If File.Exists(general.f_licencia) Then File.Delete(general.f_licencia)
+        Using g As New Guion(Function(f) TypeOf f Is license AndAlso Guion.Pulsa(CType(f, license).btn2))
+            Dim m As New main
+            Assert.False(m.LICENCIA_ACEPTADA)
+            Assert.False(File.Exists(general.f_licencia))
+            Assert.DoesNotContain("logo", g.Ventanas)
+            m.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValoracionYRegistroDeCambiosUnaVezPorVersion()
+        Using g As New Guion
+            CerrarPrograma(AbrirPrograma(g))
+            Assert.Equal({"rate", "changelog"}, g.Ventanas.Where(Function(v) v = "rate" Or v = "changelog").ToArray())
+            Assert.True(File.Exists(general.f_log_control))
+        End Using
+        Using g As New Guion
+            CerrarPrograma(AbrirPrograma(g))
+            Assert.Contains("rate", g.Ventanas)
+            Assert.DoesNotContain("changelog", g.Ventanas)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComprobacionDeVersionAlInicioSoloConLaOpcion()
+        File.WriteAllText(general.f_config, "AUTOUPDATE=0" & vbCrLf)
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            Threading.Thread.Sleep(1500)
+            Application.DoEvents()
+            Assert.False(m.version_verde.Visible Or m.version_amarillo.Visible)
+            CerrarPrograma(m)
+        End Using
+        File.WriteAllText(general.f_config, "AUTOUPDATE=1" & vbCrLf)
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            Assert.True(Esperar(Function() m.version_verde.Text <> ""))
+            Assert.Equal("You have the lastest version.", m.version_verde.Text)
+            CerrarPrograma(m)
+        End Using
+    End Sub
+End Class
