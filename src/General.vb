@@ -54,7 +54,11 @@ Public Class general
     Public Shared MaxTimeDescarga As Integer = 5000 'Describe el maximo tiempo de busqueda antes de desecharla
 
     'VARIABLES GLOBALES
-    Public Shared panelCFG As New configuration
+    ''' <summary>
+    ''' Made by main at its start, not here: this class is first used by the start's check for
+    ''' PhoenixCtrls.dll, and the panel cannot be made without that library.
+    ''' </summary>
+    Public Shared panelCFG As configuration
 
     ''' <summary>
     ''' The dialog is only shown when the network is up or a local log file exists. Returns False

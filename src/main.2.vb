@@ -56,6 +56,7 @@ Partial Public Class main
 #End Region
 
     Public Sub New()
+        panelCFG = New configuration
         InitializeComponent()
 
         crearDirs()
