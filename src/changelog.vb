@@ -14,9 +14,11 @@ Public Class changelog
     ''' </summary>
     Public Function cargarLog(ByVal descargar As Boolean) As Boolean
         If descargar Then
+            ' A failed download removes its target, so the copy is replaced only once a new one arrived.
             Try
                 crearDirs()
-                My.Computer.Network.DownloadFile(webChangeLog, f_log_file, "", "", False, MaxTimeDescarga, True)
+                My.Computer.Network.DownloadFile(webChangeLog, f_log_file & ".tmp", "", "", False, MaxTimeDescarga, True)
+                My.Computer.FileSystem.MoveFile(f_log_file & ".tmp", f_log_file, True)
             Catch ex As Exception
             End Try
         End If
