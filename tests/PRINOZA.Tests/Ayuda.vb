@@ -54,6 +54,49 @@ Public Module Ayuda
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    Public Sub DobleClic(ByVal c As Control)
+        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' The search window as a user fills it: language, term, Search; then a double click on the
+    ''' result in the given row. With no such row it is closed after the search.
+    ''' </summary>
+    Public Function Buscar(ByVal termino As String, Optional ByVal fila As Integer = 0, Optional ByVal lengua As Integer = 0, Optional ByVal vistos As List(Of String) = Nothing) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If Not TypeOf f Is buscador Then Return False
+                   Dim b As buscador = CType(f, buscador)
+                   b.idiomas.SelectedIndex = lengua
+                   b.titulo.Text = termino
+                   Pulsar(b.cbBuscar)
+                   If vistos IsNot Nothing Then
+                       vistos.AddRange(b.titulos.Items.Cast(Of String))
+                       If b.paviso.Visible Then vistos.Add(b.maviso.Text)
+                   End If
+                   If fila < 0 Or fila >= b.titulos.Items.Count Then
+                       b.DialogResult = DialogResult.Cancel
+                   Else
+                       b.titulos.SelectedIndex = fila
+                       DobleClic(b.titulos)
+                   End If
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Adds a show through "Add a TV Show", the search window and the download window.</summary>
+    Public Function AnadirSerie(ByVal m As main, ByVal termino As String, Optional ByVal fila As Integer = 0, Optional ByVal lengua As Integer = 0) As Guion
+        Dim g As New Guion(Buscar(termino, fila, lengua))
+        Pulsar(m.cbAddSerie)
+        g.Dispose()
+        Return g
+    End Function
+
+    ''' <summary>The jpg files in a folder of a show.</summary>
+    Public Function Imagenes(ByVal carpeta As String) As Integer
+        If Not Directory.Exists(carpeta) Then Return 0
+        Return Directory.GetFiles(carpeta, "*.jpg").Length
+    End Function
+
     ''' <summary>Pumps the message loop until the condition holds; False after the time is up.</summary>
     Public Function Esperar(ByVal condicion As Func(Of Boolean), Optional ByVal segundos As Integer = 20) As Boolean
         Dim fin As Date = Date.Now.AddSeconds(segundos)
@@ -119,8 +162,12 @@ Public Class Guion
     Public ReadOnly Respuestas As New Dictionary(Of String, String)
     Public ReadOnly Acciones As New List(Of Func(Of Form, Boolean))
 
+    Private ReadOnly unaVez As New List(Of Func(Of Form, Boolean))
+
+    ''' <summary>The actions given here serve once each, in their order; the usual answers after them stay.</summary>
     Public Sub New(ParamArray acciones() As Func(Of Form, Boolean))
         Me.Acciones.AddRange(acciones)
+        unaVez.AddRange(acciones)
         ' The licence is accepted as a user does: "I accept", then Accept. The splash goes by.
         Me.Acciones.Add(Function(f) AceptarLicencia(f))
         Me.Acciones.Add(Function(f) TypeOf f Is logo AndAlso Cerrar(f))
@@ -164,6 +211,7 @@ Public Class Guion
                     If accion(f) Then
                         atendidas.Add(f)
                         Ventanas.Add(f.GetType.Name)
+                        If unaVez.Remove(accion) Then Acciones.Remove(accion)
                         Exit For
                     End If
                 Next
