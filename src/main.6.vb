@@ -402,7 +402,7 @@ Partial Public Class main
                     serie_preview.Tag = dImagen.FileName
                     ' The PictureBox only serves to load the file into an Image.
                     Dim imagen As New PictureBox            '-> Mostramos la imagen
-                    imagen.Load(dImagen.FileName)
+                    imagen.Load(IO.Path.GetFullPath(dImagen.FileName))
                     serie_preview.BackgroundImage = imagen.Image
                     TBC1.SelectedIndex = 0
                 End If
