@@ -44,8 +44,9 @@ Public Class Datos
         Return d
     End Function
 
+    ''' <summary>Ids are numbers: "0080101" finds 80101, as the program pads them.</summary>
     Public Function BuscarSerie(ByVal id As String) As Serie
-        Return Series.Find(Function(s) s.Id = id)
+        Return Series.Find(Function(s) s.Id = id.TrimStart("0"c))
     End Function
 
     Public Function BuscarActor(ByVal nombre As String) As Actor

@@ -77,6 +77,9 @@ Public Class Coleccion
         Using g As New Guion
             Dim m As main = AbrirPrograma(g)
             AnadirSerie(m, "orbit", 1)
+            ' After a restart the show's link is the one the collection's folder gives.
+            CerrarPrograma(m)
+            m = AbrirPrograma(g)
             Dim d As String = Carpeta("80107", "Orbit Station Nine")
             File.Copy(d & "main_picture.jpg", d & "posters\extra.jpg")
             g.Respuestas("Do you want to update the multimedia content for:") = "Yes"
