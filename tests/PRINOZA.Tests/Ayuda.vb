@@ -119,6 +119,12 @@ Public Module Ayuda
         general.crearDirs()
     End Sub
 
+    ''' <summary>The program already rated and its change log seen: no dialog opens at the start.</summary>
+    Public Sub SinDialogosDeInicio()
+        File.WriteAllText(general.f_rate_file, "rated")
+        File.WriteAllText(general.f_log_control, "seen")
+    End Sub
+
     ''' <summary>Writes a show folder by hand, as the issue's start job describes it.</summary>
     Public Function CrearSerie(ByVal id As String, ByVal titulo As String, Optional ByVal genero As String = "Drama", Optional ByVal sinopsis As String = "A synopsis.") As String
         Dim d As String = Path.Combine(general.d_series, general.getFolderSerie(id, titulo))

@@ -4,9 +4,7 @@ Public Class Coleccion
     Public Sub New()
         IniciarServidor()
         VaciarPrograma()
-        File.WriteAllText(general.f_rate_file, "rated")
-        general.crearDirs()
-        File.WriteAllText(general.f_log_control, "seen")
+        SinDialogosDeInicio()
     End Sub
 
     Private Shared Function Carpeta(ByVal id As String, ByVal titulo As String) As String

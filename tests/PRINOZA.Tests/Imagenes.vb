@@ -6,9 +6,7 @@ Public Class ImagenesDeLaSerie
     Public Sub New()
         IniciarServidor()
         VaciarPrograma()
-        File.WriteAllText(general.f_rate_file, "rated")
-        general.crearDirs()
-        File.WriteAllText(general.f_log_control, "seen")
+        SinDialogosDeInicio()
     End Sub
 
     Private Shared Function Tamano(ByVal i As Image) As Size

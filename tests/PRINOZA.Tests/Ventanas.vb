@@ -4,9 +4,7 @@ Public Class Ventanas
     Public Sub New()
         IniciarServidor()
         VaciarPrograma()
-        File.WriteAllText(general.f_rate_file, "rated")
-        general.crearDirs()
-        File.WriteAllText(general.f_log_control, "seen")
+        SinDialogosDeInicio()
     End Sub
 
     <Fact>
