@@ -50,13 +50,12 @@ Partial Class changelog
         '
         Me.lnkSupport.BackColor = System.Drawing.Color.Transparent
         Me.lnkSupport.LinkColor = System.Drawing.Color.White
-        Me.lnkSupport.Location = New System.Drawing.Point(10, 12)
+        Me.lnkSupport.Location = New System.Drawing.Point(10, 20)
         Me.lnkSupport.Name = "lnkSupport"
-        Me.lnkSupport.Size = New System.Drawing.Size(400, 32)
+        Me.lnkSupport.Size = New System.Drawing.Size(400, 20)
         Me.lnkSupport.TabIndex = 0
         Me.lnkSupport.TabStop = True
         Me.lnkSupport.Text = "If you have any suggestion or request, just click here."
-        Me.lnkSupport.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'btnRefresh
         '
