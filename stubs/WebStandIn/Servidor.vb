@@ -5,7 +5,6 @@
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
-Imports System.Linq
 
 Public Module Servidor
     Private archivo As String
