@@ -212,20 +212,20 @@ Partial Public Class main
             If pos <> -1 Then
                 lista_series.Rows(pos).Selected = True
                 lista_series.FirstDisplayedScrollingRowIndex = pos
-                ROWACTOR1 = pos
+                ROWSERIE = pos
                 Return True
             Else
                 If lista_series.RowCount > 0 Then
                     lista_series.FirstDisplayedScrollingRowIndex = 0
-                    ROWACTOR2 = 0
+                    ROWSERIE = 0
                 Else
                     lista_series.FirstDisplayedScrollingRowIndex = -1
-                    ROWACTOR2 = -1
+                    ROWSERIE = -1
                 End If
             End If
         Catch ex As Exception
             lista_series.FirstDisplayedScrollingRowIndex = -1
-            ROWACTOR2 = -1
+            ROWSERIE = -1
         End Try
         Return False
     End Function

@@ -64,7 +64,7 @@ Partial Public Class visor_actores
         traducirGUI(infoInternet.GlowText)
     End Sub
 
-    Private Sub series_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles series.SelectedIndexChanged, roles.SelectedIndexChanged
+    Private Sub series_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles series.SelectedIndexChanged
         cargarImagen("serie")
     End Sub
 

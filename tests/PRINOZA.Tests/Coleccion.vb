@@ -96,6 +96,57 @@ Public Class Coleccion
     End Sub
 
     <Fact>
+    Public Sub TrasAnadirActualizarContenidoPreguntaPorLaSerieMostrada()
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            AnadirSerie(m, "harbor", 1)
+            ' The new show sorts before the one already listed.
+            AnadirSerie(m, "desert")
+            Pulsar(m.btnUpdateMultimedia)
+            Assert.Equal("Do you want to update the multimedia content for: Desert Kings?", g.Mensajes.Last())
+            CerrarPrograma(m)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VentanaDelActorConDosSeriesSigueAlPapelElegido()
+        Dim vistos As New List(Of String)
+        Dim elegir As Func(Of Form, Boolean) =
+            Function(f)
+                If Not TypeOf f Is visor_actores Then Return False
+                Dim v As visor_actores = CType(f, visor_actores)
+                For Each i As Integer In {1, 0}
+                    v.roles.SelectedIndex = i
+                    vistos.Add(v.series.Text & "|" & v.dSERIE.Text & "|" & v.dROLE.Text)
+                Next
+                v.series.SelectedIndex = 1
+                vistos.Add(v.roles.Text & "|" & v.dSERIE.Text & "|" & v.dROLE.Text)
+                v.Close()
+                Return True
+            End Function
+        ' One actor plays in two shows.
+        Dim datos As String() = File.ReadAllLines(DatosServidor)
+        Dim otros As New List(Of String)(datos)
+        otros.Insert(otros.FindIndex(Function(l) l.StartsWith("ACTOR=Elena Voss")) + 1, "ACTOR=Ray Duarte|Harbor Pilot|nm9100006|51006|Dust Road")
+        File.WriteAllLines(DatosServidor, otros)
+        Try
+            Using g As New Guion(elegir)
+                Dim m As main = AbrirPrograma(g)
+                AnadirSerie(m, "harbor", 1)
+                AnadirSerie(m, "desert")
+                For i As Integer = 0 To m.lista_actores1.Rows.Count - 1
+                    If m.lista_actores1(m.cactors1name.Index, i).Value = "Ray Duarte" Then m.ROWACTOR1 = i
+                Next
+                m.detallesActor1()
+                CerrarPrograma(m)
+            End Using
+        Finally
+            File.WriteAllLines(DatosServidor, datos)
+        End Try
+        Assert.Equal({"Desert Kings|Desert Kings|Sheriff Tom Vance", "Harbor Lights|Harbor Lights|Harbor Pilot", "Sheriff Tom Vance|Desert Kings|Sheriff Tom Vance"}, vistos.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub SoloPostersSegunLaConfiguracion()
         Using g As New Guion
             Dim m As main = AbrirPrograma(g)
