@@ -207,6 +207,8 @@ Partial Public Class main
     End Sub
 
     Private Sub main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono raises Load again when salir's ShowInTaskbar change recreates the window: exiting, nothing loads.
+        If SALIDA_AUTORIZADA Then Exit Sub
         If My.Computer.Network.IsAvailable Then
             ' Navigation errors are ignored, so startup does not depend on these pages loading.
             Try

@@ -228,7 +228,7 @@ Partial Public Class main
                 .FileName = ""
                 .Filter = ("JPG Files (*.jpg)|*.jpg")
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                    Dim tempFile As String = .FileName
+                    Dim tempFile As String = IO.Path.GetFullPath(.FileName)
                     Dim localFile As String = last_main_picture
                     Try
                         ' Resizes to 900x506, about 16:9 (900 * 9 / 16 = 506.25), and overwrites

@@ -266,14 +266,11 @@ Partial Public Class main
             ' When several items are selected, the last one decides which image opens.
             For Each elem As ListViewItem In contenedor.SelectedItems
                 If contenedor_rutas.Count > 0 Then
-                    ' All images of one type are taken to live in the folder of the first stored
-                    ' path. With no stored paths, ruta_imagen stays "" and the FileExists check
-                    ' opens nothing.
-                    Dim path As String = IO.Path.GetDirectoryName(contenedor_rutas(0)) & "\"
-                    ' The item text maps back to a file name with round brackets turned into
-                    ' square ones, for example "Actor (Role)" becomes "<folder>\Actor [Role].jpg".
-                    Dim nombre_banner As String = path & elem.Text.Replace("(", "[").Replace(")", "]") & ".jpg"
-                    ruta_imagen = nombre_banner
+                    ' Each item's image index is its file's place in the stored paths, which were
+                    ' added in the same order; the item text is upper case and may miss the file
+                    ' on a case-sensitive disk. With no stored paths, ruta_imagen stays "" and the
+                    ' FileExists check opens nothing.
+                    ruta_imagen = contenedor_rutas(elem.ImageIndex)
                 End If
             Next
 

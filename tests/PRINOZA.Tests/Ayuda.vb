@@ -83,6 +83,32 @@ Public Module Ayuda
                End Function
     End Function
 
+    ''' <summary>
+    ''' Answers an open-file dialog as a user does: once the folder it opens on is listed, the file
+    ''' is selected there and Open pressed. Mono's dialog is a form whose owner holds its controls;
+    ''' Open waits for the thread that draws the list's thumbnails, so it is pressed while that
+    ''' thread is between pictures (its lock free), as it is when a user clicks.
+    ''' </summary>
+    Public Function ElegirArchivo(ByVal nombre As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If f.GetType.Name <> "DialogForm" Then Return False
+                   Dim dialogo As Object = f.GetType.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                   Dim campo = Function(o As Object, n As String) o.GetType.GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+                   Dim vista As ListView = CType(GetType(FileDialog).GetField("mwfFileView", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), ListView)
+                   Dim archivo As ListViewItem = vista.Items.Cast(Of ListViewItem).FirstOrDefault(Function(i) i.Text = nombre)
+                   Dim miniaturas As Object = campo(vista, "thumbCreator")
+                   Dim cerrojo As Object = If(miniaturas Is Nothing, New Object, campo(miniaturas, "lockobject"))
+                   If archivo Is Nothing OrElse Not Threading.Monitor.TryEnter(cerrojo) Then Return False
+                   Try
+                       archivo.Selected = True
+                       CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), Button).PerformClick()
+                   Finally
+                       Threading.Monitor.Exit(cerrojo)
+                   End Try
+                   Return True
+               End Function
+    End Function
+
     ''' <summary>Adds a show through "Add a TV Show", the search window and the download window.</summary>
     Public Function AnadirSerie(ByVal m As main, ByVal termino As String, Optional ByVal fila As Integer = 0, Optional ByVal lengua As Integer = 0) As Guion
         Dim g As New Guion(Buscar(termino, fila, lengua))

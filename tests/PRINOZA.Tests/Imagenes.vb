@@ -16,39 +16,41 @@ Public Class ImagenesDeLaSerie
     <Fact>
     Public Sub ImagenPrincipalSuEdicionYElPosterElegido()
         Dim d As String = general.d_series & general.getFolderSerie("80108", "The Glass Kitchen") & "\"
-        Dim nueva As String = Path.Combine(Path.GetTempPath(), "nueva-principal.jpg")
-        Using b As New Bitmap(640, 480), gr As Graphics = Graphics.FromImage(b)
-            gr.Clear(Color.Red)
-            b.Save(nueva, Imaging.ImageFormat.Jpeg)
-        End Using
-        Using g As New Guion
+        Using g As New Guion(ElegirArchivo("80108-1.jpg"))
             Dim m As main = AbrirPrograma(g)
             AnadirSerie(m, "glass")
             Assert.Equal(New Size(900, 506), Tamano(m.tpSYNOPSIS.BackgroundImage))
-            ' What "Edit main picture" does with the chosen file, on the path the show's load keeps.
-            Assert.True(general.redimensionarImagen(nueva, m.last_main_picture, 900, 506, Imaging.ImageFormat.Jpeg))
-            Using b As New Bitmap(Path.GetFullPath(d & "main_picture.jpg"))
+            ' "Edit main picture" with a fan art file picked in the folder its dialog opens on.
+            Pulsar(m.btnEditMainPict)
+            Assert.Empty(g.Mensajes)
+            Using b As New Bitmap(Path.GetFullPath(d & "main_picture.jpg")), fanart As New Bitmap(Path.GetFullPath(d & "fanart\80108-1.jpg"))
                 Assert.Equal(New Size(900, 506), b.Size)
-                Assert.True(b.GetPixel(450, 250).R > 200)
+                Dim a As Color = b.GetPixel(5, 5), c As Color = fanart.GetPixel(5, 5)
+                Assert.True(Math.Abs(CInt(a.R) - c.R) + Math.Abs(CInt(a.G) - c.G) + Math.Abs(CInt(a.B) - c.B) < 30)
             End Using
             CerrarPrograma(m)
         End Using
-        ' "Set a poster" writes the chosen file's name into posters\default.ini.
-        File.WriteAllText(d & "posters\default.ini", "80108-2.jpg")
-        Using g As New Guion
+        ' "Set a poster" on the show chosen in the list writes the file's name into posters\default.ini
+        ' and shows it, also when the show is chosen again; "Use random posters" removes it.
+        Using g As New Guion(ElegirArchivo("80108-2.jpg"))
             Dim m As main = AbrirPrograma(g)
-            For i As Integer = 1 To 4
-                m.seleccionar_serie_lista1(0)
+            m.seleccionar_serie_lista1(0)
+            Pulsar(m.btnForzarPoster)
+            Assert.Equal("80108-2.jpg", File.ReadAllText(d & "posters\default.ini"))
+            For i As Integer = 1 To 3
                 Assert.EndsWith("80108-2.jpg", CStr(m.serie_preview.Tag))
                 Assert.False(m.noPoster.Visible)
+                m.seleccionar_serie_lista1(0)
             Next
+            Pulsar(m.btnPosterRandom)
+            Assert.False(File.Exists(d & "posters\default.ini"))
             CerrarPrograma(m)
         End Using
     End Sub
 
     <Fact>
     Public Sub VistaPreviaDeDescargaVisorDeImagenesYFotosDeActores()
-        Dim vistas As New List(Of Size)
+        Dim vistas As New List(Of String)
         Dim previa As Size
         Dim verDescarga As Func(Of Form, Boolean) =
             Function(f)
@@ -60,11 +62,10 @@ Public Class ImagenesDeLaSerie
             Function(f)
                 If Not TypeOf f Is visor_imagenes Then Return False
                 Dim v As visor_imagenes = CType(f, visor_imagenes)
-                vistas.Add(Tamano(v.main_imagen.Image))
-                Pulsar(v.btnNext)
-                vistas.Add(Tamano(v.main_imagen.Image))
-                Pulsar(v.btnPrev)
-                vistas.Add(Tamano(v.main_imagen.Image))
+                For Each boton As Control In {v.btnNext, v.btnPrev, v.btnPrev}
+                    vistas.Add(v.header2.Text & " " & Tamano(v.main_imagen.Image).ToString)
+                    Pulsar(boton)
+                Next
                 v.Close()
                 Return True
             End Function
@@ -76,13 +77,14 @@ Public Class ImagenesDeLaSerie
                 f.Close()
                 Return True
             End Function
-        Using g As New Guion(Buscar("night", 1), verDescarga, verImagen, verActor)
+        Using g As New Guion(Buscar("night"), verDescarga, verImagen, verActor)
             Dim m As main = AbrirPrograma(g)
             Pulsar(m.cbAddSerie)
             Assert.Equal(New Size(960, 540), previa)
-            m.TBC2.SelectedIndex = m.tpPOSTERS_index
-            m.CPOSTERS.Items(0).Selected = True
-            Assert.Equal({New Size(340, 500), New Size(340, 500), New Size(340, 500)}, vistas.ToArray())
+            ' A banner clicked in the gallery opens in the image viewer; next and previous go round.
+            m.TBC2.SelectedIndex = m.tpBANNERS_index
+            m.cBANNERS.Items(0).Selected = True
+            Assert.Equal({"BANNERS :: 80101-g1 {Width=758, Height=140}", "BANNERS :: 80101-g2 {Width=758, Height=140}", "BANNERS :: 80101-g1 {Width=758, Height=140}"}, vistas.ToArray())
             m.ROWACTOR1 = 0
             m.cargarPreviewActor1()
             Assert.Equal(New Size(150, 225), Tamano(m.actor_preview1.BackgroundImage))

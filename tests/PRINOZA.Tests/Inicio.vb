@@ -53,6 +53,33 @@ Public Class Inicio
     End Sub
 
     <Fact>
+    Public Sub SalirConSiGuardaLasValoracionesSinVolverACargar()
+        Dim d As String = CrearSerie("123", "Zeta Show")
+        SinDialogosDeInicio()
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            m.lista_series.Item(m.cnota.Index, 0).Value = "08 - Very Good"
+            ' Without Rated.ini a load would ask for a rating; exiting must not load again.
+            File.Delete(general.f_rate_file)
+            g.Respuestas("Do you want to exit?") = "Yes"
+            ' The exit ends by handing the vendor's page to the desktop, which Mono refuses.
+            m.Close()
+            ' In the program Mono raises Load again when the exit recreates the window; here it is
+            ' raised the same way.
+            GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {EventArgs.Empty})
+            Assert.Equal({"Do you want to exit?", "Cannot find the specified file"}, g.Mensajes.ToArray())
+            Assert.DoesNotContain("rate", g.Ventanas)
+            Assert.Contains("NOTA=08 - Very Good", File.ReadAllText(Path.Combine(d, "data.ini")))
+            CerrarPrograma(m)
+        End Using
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            Assert.Equal("08 - Very Good", m.lista_series.Item(m.cnota.Index, 0).Value)
+            CerrarPrograma(m)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ValoracionYRegistroDeCambiosUnaVezPorVersion()
         Using g As New Guion
             CerrarPrograma(AbrirPrograma(g))
