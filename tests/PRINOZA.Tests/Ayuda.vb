@@ -84,24 +84,33 @@ Public Module Ayuda
     End Function
 
     ''' <summary>
-    ''' Answers an open-file dialog as a user does: once the folder it opens on is listed, the file
-    ''' is selected there and Open pressed. Mono's dialog is a form whose owner holds its controls;
-    ''' Open waits for the thread that draws the list's thumbnails, so it is pressed while that
-    ''' thread is between pictures (its lock free), as it is when a user clicks.
+    ''' Answers an open-file dialog as a user does: a file name is typed in the folder the dialog
+    ''' opens on, a full path's folder is typed and opened first; then Open. Mono's dialog is a form
+    ''' whose owner holds its controls. Open waits for the thread that draws the list's thumbnails,
+    ''' so it is pressed while that thread is between pictures (its lock free), as a user's click is.
     ''' </summary>
-    Public Function ElegirArchivo(ByVal nombre As String) As Func(Of Form, Boolean)
+    Public Function ElegirArchivo(ByVal archivo As String) As Func(Of Form, Boolean)
         Return Function(f)
-                   If f.GetType.Name <> "DialogForm" Then Return False
-                   Dim dialogo As Object = f.GetType.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                   Dim campo = Function(o As Object, n As String) o.GetType.GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
-                   Dim vista As ListView = CType(GetType(FileDialog).GetField("mwfFileView", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), ListView)
-                   Dim archivo As ListViewItem = vista.Items.Cast(Of ListViewItem).FirstOrDefault(Function(i) i.Text = nombre)
-                   Dim miniaturas As Object = campo(vista, "thumbCreator")
-                   Dim cerrojo As Object = If(miniaturas Is Nothing, New Object, campo(miniaturas, "lockobject"))
-                   If archivo Is Nothing OrElse Not Threading.Monitor.TryEnter(cerrojo) Then Return False
+                   ' A dialog this answer has begun to move is left to it.
+                   If f.GetType.Name <> "DialogForm" OrElse (f.Tag IsNot Nothing AndAlso CStr(f.Tag) <> archivo) Then Return False
+                   Dim campo = Function(o As Object, t As Type, n As String) t.GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+                   Dim dialogo As Object = campo(f, f.GetType, "owner")
+                   Dim vista As Object = campo(dialogo, GetType(FileDialog), "mwfFileView")
+                   Dim caja As Control = CType(campo(dialogo, GetType(FileDialog), "fileNameComboBox"), Control)
+                   Dim abrir As Button = CType(campo(dialogo, GetType(FileDialog), "openSaveButton"), Button)
+                   Dim miniaturas As Object = campo(vista, vista.GetType, "thumbCreator")
+                   Dim cerrojo As Object = If(miniaturas Is Nothing, New Object, campo(miniaturas, miniaturas.GetType, "lockobject"))
+                   If Not Threading.Monitor.TryEnter(cerrojo) Then Return False
                    Try
-                       archivo.Selected = True
-                       CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), Button).PerformClick()
+                       Dim carpeta As String = Path.GetDirectoryName(archivo)
+                       If Path.IsPathRooted(archivo) AndAlso CStr(campo(vista, vista.GetType, "currentRealFolder")).TrimEnd("/"c) <> carpeta Then
+                           caja.Text = carpeta
+                           abrir.PerformClick()
+                           f.Tag = archivo
+                           Return False
+                       End If
+                       caja.Text = Path.GetFileName(archivo)
+                       abrir.PerformClick()
                    Finally
                        Threading.Monitor.Exit(cerrojo)
                    End Try
@@ -151,7 +160,7 @@ Public Module Ayuda
         File.WriteAllText(general.f_log_control, "seen")
     End Sub
 
-    ''' <summary>Writes a show folder by hand, as the issue's start job describes it.</summary>
+    ''' <summary>Writes a show folder by hand, with the data.ini and synopsis.ini the program keeps for a show.</summary>
     Public Function CrearSerie(ByVal id As String, ByVal titulo As String, Optional ByVal genero As String = "Drama", Optional ByVal sinopsis As String = "A synopsis.") As String
         Dim d As String = Path.Combine(general.d_series, general.getFolderSerie(id, titulo))
         Directory.CreateDirectory(d)

@@ -62,8 +62,8 @@ Public Class Inicio
             ' Without Rated.ini a load would ask for a rating; exiting must not load again.
             File.Delete(general.f_rate_file)
             g.Respuestas("Do you want to exit?") = "Yes"
-            ' The exit ends by handing the vendor's page to the desktop, which Mono refuses.
-            m.Close()
+            ' File > Exit.. ends by handing the vendor's page to the desktop, which Mono refuses.
+            m.m1b.PerformClick()
             ' In the program Mono raises Load again when the exit recreates the window; here it is
             ' raised the same way.
             GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {EventArgs.Empty})
@@ -77,6 +77,64 @@ Public Class Inicio
             Assert.Equal("08 - Very Good", m.lista_series.Item(m.cnota.Index, 0).Value)
             CerrarPrograma(m)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConfiguracionElegidaSeGuardaAlSalirYSeLeeAlIniciar()
+        CrearSerie("123", "Zeta Show")
+        Dim elegir = Sub(r As RadioButton)
+                         r.Checked = True
+                         GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                     End Sub
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            m.m2.PerformClick()
+            Dim p As configuration = general.panelCFG
+            Dim contenido = Function() {p.OPTION_DOWNLOAD_ACTORS.Checked, p.OPTION_DOWNLOAD_BANNERS.Checked, p.OPTION_DOWNLOAD_FANART.Checked, p.OPTION_DOWNLOAD_POSTERS.Checked}
+            ' The four content boxes are never all off: clearing the last one turns all four on.
+            For Each c As CheckBox In {p.OPTION_DOWNLOAD_ACTORS, p.OPTION_DOWNLOAD_BANNERS, p.OPTION_DOWNLOAD_FANART}
+                Pulsar(c)
+            Next
+            Assert.Equal({False, False, False, True}, contenido())
+            Pulsar(p.OPTION_DOWNLOAD_POSTERS)
+            Assert.Equal({True, True, True, True}, contenido())
+            Pulsar(p.OPTION_DOWNLOAD_BANNERS)
+            Pulsar(p.OPTION_AUTOUPDATE)
+            ' A language chosen is written to idioma.ini; Automatic removes it. Each asks for a restart.
+            elegir(p.idioma_ES)
+            Assert.Equal("ES", File.ReadAllText(idioma.f_forzar_idioma).Trim())
+            elegir(p.idioma_AUTO)
+            Assert.False(File.Exists(idioma.f_forzar_idioma))
+            Assert.Equal(2, g.Mensajes.Count)
+            g.Respuestas("Do you want to exit?") = "Yes"
+            m.m1b.PerformClick()
+            Assert.Contains("DOWNLOAD_BANNERS=0", File.ReadAllLines(general.f_config))
+            CerrarPrograma(m)
+        End Using
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            Dim p As configuration = general.panelCFG
+            Assert.Equal({True, False, True, True, False}, {p.OPTION_DOWNLOAD_ACTORS.Checked, p.OPTION_DOWNLOAD_BANNERS.Checked, p.OPTION_DOWNLOAD_FANART.Checked, p.OPTION_DOWNLOAD_POSTERS.Checked, p.OPTION_AUTOUPDATE.Checked})
+            CerrarPrograma(m)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InterfazEnEspanolConElIdiomaElegido()
+        idioma.forzarIdiomaInterfaz("ES")
+        Try
+            ' As My.MyApplication does at start.
+            idioma.cargarIdiomaSistema()
+            Using g As New Guion
+                Dim m As main = AbrirPrograma(g)
+                Dim espanol = Function(texto As String) CStr(idioma.I_ESPAÑOL(idioma.I_ENGLISH.IndexOf(texto)))
+                Assert.Equal({espanol("Add a TV Show"), espanol("Remove All"), espanol("Exit.."), espanol("Update list..")}, {m.cbAddSerie.GlowText, m.btnRemove2.GlowText, m.m1b.Text, m.m1a.Text})
+                Assert.NotEqual("Add a TV Show", m.cbAddSerie.GlowText)
+                CerrarPrograma(m)
+            End Using
+        Finally
+            idioma.forzarIdiomaInterfaz("AUTO")
+        End Try
     End Sub
 
     <Fact>

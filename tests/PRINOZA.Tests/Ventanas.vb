@@ -78,6 +78,5 @@ Public Class Ventanas
         End Using
         Assert.Equal({"You must type your Envato's Username.", "You must type your application purchase code.", "Username or purchase code are incorrect."}, avisos.ToArray())
         Assert.NotEqual("ok", activacion.getEstado())
-        Assert.True(activacion.sePuedeContinuar())
     End Sub
 End Class

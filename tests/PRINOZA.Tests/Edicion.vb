@@ -1,0 +1,130 @@
+' Editing the collection from the main window: seasons and chapters, synopsis, removing shows and
+' reloading the list.
+<Collection("Programa")>
+Public Class Edicion
+    Public Sub New()
+        IniciarServidor()
+        VaciarPrograma()
+        SinDialogosDeInicio()
+    End Sub
+
+    ''' <summary>The text dialog answered with the given text and Accept.</summary>
+    Private Shared Function Escribir(ByVal texto As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If Not TypeOf f Is textinput Then Return False
+                   CType(f, textinput).valor.Text = texto
+                   Pulsar(CType(f, textinput).btnOk)
+                   Return True
+               End Function
+    End Function
+
+    Private Shared Function Columna(ByVal lista As DataGridView, ByVal indice As Integer) As String()
+        Return lista.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(indice).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub TemporadasYCapitulosDesdeEditarContenido()
+        Dim d As String = CrearSerie("123", "Zeta Show")
+        Dim ficheros As String() = {Path.Combine(Path.GetTempPath(), "zeta-1.avi"), Path.Combine(Path.GetTempPath(), "zeta-2.avi")}
+        For Each c As String In ficheros
+            File.WriteAllText(c, "")
+        Next
+        ' The window's steps run after the tick that found it, so the dialogs they open are answered too.
+        Dim editar As Func(Of Form, Boolean) =
+            Function(f)
+                If Not TypeOf f Is capitulos Then Return False
+                Dim c As capitulos = CType(f, capitulos)
+                c.BeginInvoke(New Action(Sub()
+                                             Pulsar(c.btnAdd1)
+                                             Pulsar(c.btnAdd1)
+                                             c.TEMPORADAS_v.SelectedIndex = 1
+                                             Pulsar(c.btnAdd2)
+                                             Pulsar(c.btnAdd2)
+                                             Pulsar(c.btnOk)
+                                         End Sub))
+                Return True
+            End Function
+        Using g As New Guion(editar, Escribir("1-3"), Escribir("2"), ElegirArchivo(ficheros(0)), ElegirArchivo(ficheros(1)))
+            Dim m As main = AbrirPrograma(g)
+            Pulsar(m.btnChapters)
+            Assert.Equal({"Already exists a SEASON with that name."}, g.Mensajes.ToArray())
+            Assert.Equal({"SEASON 1.season", "SEASON 2.season", "SEASON 3.season"}, Directory.GetFiles(Path.Combine(d, "chapters")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
+            Assert.Equal(ficheros, File.ReadAllLines(Path.Combine(d, "chapters", "SEASON 2.season")))
+            Assert.Equal({"SEASON 1", "SEASON 2", "SEASON 3"}, Columna(m.lista_temporadas, 0).OrderBy(Function(s) s).ToArray())
+            ' A chapter file gone is listed as missing when its season is shown.
+            File.Delete(ficheros(1))
+            m.ROWTEMPORADA = Array.IndexOf(Columna(m.lista_temporadas, 0), "SEASON 2")
+            m.seleccionar_temporada()
+            Assert.Equal({"zeta-1", "zeta-2"}, Columna(m.lista_capitulos, m.cchapter.Index))
+            Assert.Equal({"True", "False"}, Columna(m.lista_capitulos, m.cchapterexists.Index))
+            CerrarPrograma(m)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditarSinopsisGuardaAlAceptarYNadaAlCancelar()
+        Dim d As String = CrearSerie("123", "Zeta Show", "Drama", "Old synopsis.")
+        Dim editar = Function(texto As String, boton As String) New Func(Of Form, Boolean)(
+            Function(f)
+                If Not TypeOf f Is synopsisEdit Then Return False
+                Dim s As synopsisEdit = CType(f, synopsisEdit)
+                s.synopsis.Text = texto
+                Pulsar(If(boton = "OK", s.btnOk, s.btnCancel))
+                Return True
+            End Function)
+        Using g As New Guion(editar("New synopsis.", "OK"), editar("Discarded.", "Cancel"))
+            Dim m As main = AbrirPrograma(g)
+            Pulsar(m.btnEditSynopsis)
+            Assert.Equal("New synopsis.", File.ReadAllText(Path.Combine(d, "synopsis.ini")))
+            Assert.Equal("New synopsis.", m.sinopsis.Text)
+            Pulsar(m.btnEditSynopsis)
+            Assert.Equal("New synopsis.", File.ReadAllText(Path.Combine(d, "synopsis.ini")))
+            Assert.Equal("New synopsis.", m.sinopsis.Text)
+            CerrarPrograma(m)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QuitarUnaSerieYQuitarTodasConDosConfirmaciones()
+        Dim carpetas As String() = {CrearSerie("101", "Alpha Show"), CrearSerie("102", "Beta Show"), CrearSerie("103", "Gamma Show")}
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            m.lista_series.ClearSelection()
+            m.lista_series.Rows(1).Selected = True
+            g.Respuestas("Do you want to delete the data for the current TV Show?") = "Yes"
+            Pulsar(m.btnRemove1)
+            Assert.Equal(1, g.Mensajes.Count)
+            Assert.Equal({True, False, True}, carpetas.Select(Function(c) Directory.Exists(c)).ToArray())
+            Assert.Equal({"Alpha Show", "Gamma Show"}, Columna(m.lista_series, m.ctitulo.Index))
+            ' Remove All asks twice; No at the second keeps everything.
+            g.Respuestas("Do you want to delete all data?") = "Yes"
+            Pulsar(m.btnRemove2)
+            Assert.Equal(3, g.Mensajes.Count)
+            Assert.Equal(2, m.lista_series.Rows.Count)
+            Assert.True(Directory.Exists(carpetas(2)))
+            g.Respuestas("This operation is irreversible, Are you sure?") = "Yes"
+            Pulsar(m.btnRemove2)
+            Assert.Equal(0, m.lista_series.Rows.Count)
+            Assert.False(carpetas.Any(Function(c) Directory.Exists(c)))
+            CerrarPrograma(m)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ActualizarListaMuestraUnaSerieCreadaAMano()
+        CrearSerie("101", "Alpha Show")
+        Using g As New Guion
+            Dim m As main = AbrirPrograma(g)
+            CrearSerie("102", "Beta Show")
+            m.m1a.PerformClick()
+            Assert.Equal({"Alpha Show", "Beta Show"}, Columna(m.lista_series, m.ctitulo.Index))
+            CerrarPrograma(m)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FormatosDeVideoConocidos()
+        Assert.True(formatos.valido(".mkv"))
+        Assert.False(formatos.valido("mp3"))
+    End Sub
+End Class
