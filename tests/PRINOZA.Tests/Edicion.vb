@@ -64,15 +64,15 @@ Public Class Edicion
     <Fact>
     Public Sub EditarSinopsisGuardaAlAceptarYNadaAlCancelar()
         Dim d As String = CrearSerie("123", "Zeta Show", "Drama", "Old synopsis.")
-        Dim editar = Function(texto As String, boton As String) New Func(Of Form, Boolean)(
+        Dim editar = Function(texto As String, aceptar As Boolean) New Func(Of Form, Boolean)(
             Function(f)
                 If Not TypeOf f Is synopsisEdit Then Return False
                 Dim s As synopsisEdit = CType(f, synopsisEdit)
                 s.synopsis.Text = texto
-                Pulsar(If(boton = "OK", s.btnOk, s.btnCancel))
+                Pulsar(If(aceptar, s.btnOk, s.btnCancel))
                 Return True
             End Function)
-        Using g As New Guion(editar("New synopsis.", "OK"), editar("Discarded.", "Cancel"))
+        Using g As New Guion(editar("New synopsis.", True), editar("Discarded.", False))
             Dim m As main = AbrirPrograma(g)
             Pulsar(m.btnEditSynopsis)
             Assert.Equal("New synopsis.", File.ReadAllText(Path.Combine(d, "synopsis.ini")))
