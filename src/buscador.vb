@@ -158,9 +158,8 @@ Public Class buscador
                             While genero.StartsWith("|")
                                 genero = genero.Substring(1)
                             End While
-                            ' An empty genre throws here, and the inner Catch drops that whole row
-                            ' from all three lists.
-                            If genero.Chars(genero.Length - 1) = "|" Then
+                            ' An empty genre is kept as it is.
+                            If genero.EndsWith("|") Then
                                 Dim i As Integer = 0
                                 Dim nuevo As String = ""
                                 While i < genero.Length - 1
@@ -188,6 +187,8 @@ Public Class buscador
             result.Add(listaGeneros)
             result.Add(listaEnlaces)
         Catch ex As Exception
+            ' A page not in the expected form gives three empty lists.
+            result = New ArrayList From {New ArrayList, New ArrayList, New ArrayList}
         End Try
         Return result
     End Function

@@ -110,8 +110,8 @@ Public Class capitulos
             If TEMPORADAS.Contains(n1) Then
                 Dim temp As String = ""
                 For i1 As Integer = 0 To TEMPORADAS.Count - 1
-                    temp = TEMPORADAS(i1).ToString.ToLower
-                    If n1.ToLower = temp.ToLower Then
+                    temp = TEMPORADAS(i1).ToString
+                    If n1 = temp Then
                         Dim A As ArrayList = CAPITULOS(i1)
                         If Not A.Contains(link) Then
                             A.Add(link)
@@ -168,10 +168,9 @@ Public Class capitulos
                         Dim s As String
                         For i2 As Integer = i0 To i1 - 1
                             s = i2
-                            ' Pads to the width of i1, which is one past the upper bound. "1-10"
-                            ' gives i1 = 11, so seasons 01..10; "1-9" gives i1 = 10, so 01..09 as
-                            ' well.
-                            While s.Length < i1.ToString.Length
+                            ' Pads to the width of the upper bound, i1 - 1. "1-10" gives seasons
+                            ' 01..10; "1-9" gives 1..9.
+                            While s.Length < (i1 - 1).ToString.Length
                                 s = "0" & s
                             End While
                             'If Has more than 1 digit in start, add a new digit

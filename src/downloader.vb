@@ -89,6 +89,8 @@ Public Class downloader
     End Sub
 
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
+        ' Stopped as in tcontrol_Tick, so the countdown cannot start a second download.
+        tcontrol.Enabled = False
         iniciarDescarga()
     End Sub
 

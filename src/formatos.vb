@@ -4,7 +4,7 @@ Public Class formatos
         formato = formato.ToUpper
         formato = formato.Replace(".", "")
         Select Case formato
-            Case "AVI", "MPEG", "DIVX", "XVID", "3IVX", "D4", "H.264", "CINEPAK", "THEORA", "DIRAC", "VC-2", "MJPEG", "WMV", "MOV", "VP", "RV", "MKV"
+            Case "AVI", "MPEG", "DIVX", "XVID", "3IVX", "D4", "H264", "CINEPAK", "THEORA", "DIRAC", "VC-2", "MJPEG", "WMV", "MOV", "VP", "RV", "MKV"
                 Return True
             Case Else
                 Return False

@@ -32,8 +32,9 @@ Public Class idioma
             Dim s As New StreamReader(f_forzar_idioma, System.Text.Encoding.Default, True)
             ' Only the first line counts, and case is ignored, so "es" is accepted. An empty file
             ' makes ReadLine return Nothing, and ToUpper then throws into the Catch, giving "".
-            ID_IDIOMA = s.ReadLine.ToUpper
+            ID_IDIOMA = s.ReadLine
             s.Close()
+            ID_IDIOMA = ID_IDIOMA.ToUpper
             If ID_IDIOMA = "ES" Then
                 ID_IDIOMA = "ES"
             ElseIf ID_IDIOMA = "EN" Then
@@ -101,7 +102,7 @@ Public Class idioma
             Else
                 ' Any other value clears the saved choice. This session switches to English, and
                 ' the next start detects the system language.
-                My.Computer.FileSystem.DeleteFile(f_forzar_idioma)
+                If File.Exists(f_forzar_idioma) Then My.Computer.FileSystem.DeleteFile(f_forzar_idioma)
                 idioma_general = "EN"
             End If
 

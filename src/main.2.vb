@@ -103,8 +103,8 @@ Partial Public Class main
     End Sub
 
     Private Sub main_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' An exit already authorised by salir closes without asking. Otherwise the close is
-        ' cancelled unless the user answers Yes.
+        ' An exit already authorised by salir closes without asking, and salir returns at once.
+        ' Otherwise the close is cancelled unless the user answers Yes.
         If SALIDA_AUTORIZADA Then
             Me.salir()
         Else
@@ -182,6 +182,8 @@ Partial Public Class main
     End Sub
 
     Public Sub salir()
+        ' The FormClosing raised by Application.Exit below comes back here: the exit runs once.
+        If Me.SALIDA_AUTORIZADA Then Exit Sub
         ' Set before Application.Exit so the FormClosing event it raises skips the exit
         ' confirmation.
         Me.SALIDA_AUTORIZADA = True

@@ -292,9 +292,8 @@ Partial Public Class main
                 Dim ruta As String = ""
 
                 Try
-                    ' Image i and archivos(i) name the same file only while every earlier file in
-                    ' archivos loaded; a skipped file shifts the images relative to the array.
-                    ruta = archivos(i).FullName
+                    ' rutas_actors holds the path of each image that loaded, in the images' order.
+                    ruta = rutas_actors(i)
                 Catch ex As Exception
                     ruta = ""
                 End Try
@@ -625,6 +624,7 @@ Partial Public Class main
                         CURRENT_SHOW = ""
                         Dim dw As New downloader(n_datos, True)
                         dw.ShowDialog()
+                        dw.Dispose()
                         Me.tcontrol.Enabled = antes
                     End If
 
@@ -649,6 +649,7 @@ Partial Public Class main
 
         End If
 
+        nv_serie.Dispose()
         Me.panel_estado_main.Visible = False
         Application.DoEvents()
 

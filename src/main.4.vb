@@ -31,11 +31,10 @@ Partial Public Class main
                 lista_series.Rows(a).Selected = False
             Next
             ' The row index is kept, not the series, so after a sort the selected row can hold a
-            ' different series. The index is stored before the select, so an index past the last
-            ' row, or row 0 of an empty grid, is still stored even though the select throws and is
-            ' swallowed.
-            ROWSERIE = forzarPos
+            ' different series. The index is stored after the select, so an index past the last
+            ' row, or row 0 of an empty grid, throws first and is not stored.
             lista_series.Rows(forzarPos).Selected = True
+            ROWSERIE = forzarPos
         Catch ex As Exception
 
         End Try

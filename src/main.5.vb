@@ -146,7 +146,7 @@ Partial Public Class main
                 End Try
             Next
 
-            If dir_cap <> "" Then
+            If CURRENT_DIR <> "" Then
                 My.Computer.FileSystem.CreateDirectory(dir_cap)
 
                 Dim i As Integer = 0
@@ -198,7 +198,7 @@ Partial Public Class main
                         Loop
                         sw.Close()
                     Catch ex As Exception
-
+                        MsgBox(idioma.traducir("There was an error while performing the operation."), MsgBoxStyle.Exclamation, idioma.traducir("Warning"))
                     End Try
                     i = i + 1
                 Loop
@@ -538,6 +538,7 @@ Partial Public Class main
                         Catch ex2 As Exception
                             tpSYNOPSIS.BackgroundImage = iActorNotExists.Image
                         End Try
+                        My.Computer.FileSystem.DeleteFile(path_tmp)
                     Catch ex As Exception
                         ' Any other load failure shows the iActorNotExists image.
                         tpSYNOPSIS.BackgroundImage = iActorNotExists.Image

@@ -394,6 +394,8 @@ Partial Public Class main
                     ' back, so the two must stay the same.
                     escribidor.Write(IO.Path.GetFileName(dImagen.FileName))
                     escribidor.Close()
+                    ' A poster picked in another folder is copied into this one, where its name is read.
+                    If Not My.Computer.FileSystem.FileExists(dir_poster & IO.Path.GetFileName(dImagen.FileName)) Then My.Computer.FileSystem.CopyFile(dImagen.FileName, dir_poster & IO.Path.GetFileName(dImagen.FileName))
                     ' Tag must hold the full path, because clicking the preview opens Tag and
                     ' setPosterRandom takes its folder from it.
                     serie_preview.Tag = dImagen.FileName
@@ -601,6 +603,9 @@ Partial Public Class main
                     noPoster.Visible = True
                     If nombre_serie <> "" Then noPoster.Text = nombre_serie Else noPoster.Text = "No poster"
                 End If
+            Else
+                ' A show folder missing from disk shows "no poster" through the Catch.
+                Throw New IO.DirectoryNotFoundException(ruta_serie)
             End If
         Catch ex As Exception
             serie_preview.Tag = ""

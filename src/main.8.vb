@@ -28,10 +28,12 @@ Partial Public Class main
                 mi_Request = System.Net.WebRequest.Create(s_actualizacion)
                 mi_Response = mi_Request.GetResponse()
                 mi_StreamReader = New System.IO.StreamReader(mi_Response.GetResponseStream())
-                ' Only the first line of the reply is read and parsed with CDec. Anything
-                ' non-numeric throws and ends in the Catch below.
-                mi_Dato = CDec(mi_StreamReader.ReadLine())
+                ' Only the first line of the reply is read, and parsed with a dot as the decimal
+                ' separator whatever the system's. Anything non-numeric throws and ends in the Catch
+                ' below.
+                Dim linea As String = mi_StreamReader.ReadLine()
                 mi_StreamReader.Close()
+                mi_Dato = Convert.ToDecimal(linea, Globalization.CultureInfo.InvariantCulture)
                 ' Once SALIDA_AUTORIZADA is set, leave during the blocking request without
                 ' touching the status labels again.
                 If SALIDA_AUTORIZADA Then Exit Sub
@@ -139,10 +141,10 @@ Partial Public Class main
             ._FANART = New ArrayList
             ._POSTERS = New ArrayList
         End With
-        ' The first failing row ends the loop silently. Rows after it are not saved.
-        Try
-            Dim i As Integer
-            For i = 0 To lista_series.RowCount - 1
+        ' A failing row is reported and the rows after it are still saved.
+        Dim i As Integer
+        For i = 0 To lista_series.RowCount - 1
+            Try
                 Dim file_temp As String = My.Computer.FileSystem.GetTempFileName
                 ' The cpathlocal value is joined directly, so it must end with a separator.
                 ' "C:\Series\Lost\" gives "C:\Series\Lost\data.ini".
@@ -174,9 +176,11 @@ Partial Public Class main
                 ' data.ini is replaced only after the temporary file has been fully written and
                 ' closed.
                 My.Computer.FileSystem.CopyFile(file_temp, pathlocal, True)
-            Next
-        Catch ex As Exception
-        End Try
+                My.Computer.FileSystem.DeleteFile(file_temp)
+            Catch ex As Exception
+                MsgBox(idioma.traducir("There was an error while performing the operation."), MsgBoxStyle.Exclamation, idioma.traducir("Warning"))
+            End Try
+        Next
     End Sub
 
     Private Sub lnkFull_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkFull.Click

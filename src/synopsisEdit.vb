@@ -29,28 +29,33 @@ Public Class synopsisEdit
             synopsis.Text = lufa.ReadToEnd
             lufa.Close()
 
-        Catch ex As Exception
+        Catch ex As FileNotFoundException
 
+        Catch ex As Exception
+            ' A synopsis that exists but cannot be read is not overwritten with the empty box.
+            btnOk.Enabled = False
+            MsgBox(idioma.traducir("There was an error while performing the operation."), MsgBoxStyle.Exclamation, idioma.traducir("Warning"))
         End Try
     End Sub
-    Public Sub guardarDatos()
+    Public Function guardarDatos() As Boolean
         Try
             ' False truncates the file instead of appending to it.
             Dim lufa As New StreamWriter(fSynopsis, False, System.Text.Encoding.Default)
 
             lufa.Write(synopsis.Text)
             lufa.Close()
-
+            Return True
         Catch ex As Exception
-
+            MsgBox(idioma.traducir("There was an error while performing the operation."), MsgBoxStyle.Exclamation, idioma.traducir("Warning"))
+            Return False
         End Try
-    End Sub
+    End Function
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        ' Save before setting DialogResult, which closes a dialog shown with ShowDialog.
-        guardarDatos()
-        Me.DialogResult = Windows.Forms.DialogResult.OK
+        ' Save before setting DialogResult, which closes a dialog shown with ShowDialog. A failed
+        ' save keeps the dialog open.
+        If guardarDatos() Then Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 End Class

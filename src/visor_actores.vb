@@ -399,8 +399,11 @@ Partial Public Class visor_actores
                             ' written.
                             If estaDentroDeCarpeta(getDirActorKnown(nombre_actor), path_final) Then
                                 ' Existing files are overwritten, and each download is limited by
-                                ' MaxTimeDescarga.
-                                My.Computer.Network.DownloadFile(newP, path_final, "", "", False, MaxTimeDescarga, True)
+                                ' MaxTimeDescarga. A failed poster is skipped, not the rest.
+                                Try
+                                    My.Computer.Network.DownloadFile(newP, path_final, "", "", False, MaxTimeDescarga, True)
+                                Catch ex As Exception
+                                End Try
                             End If
 
                         End If
@@ -502,9 +505,9 @@ Partial Public Class visor_actores
     Sub cargar_imagenes_known_for()
 
         Try
-            ' A missing folder makes this throw; that is ignored, and the folder is recreated just
-            ' below.
-            My.Computer.FileSystem.DeleteDirectory(d_actorKnown, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            ' Only an empty folder is removed: one holding posters, or a missing one, makes this
+            ' throw; that is ignored, and the folder is recreated just below.
+            My.Computer.FileSystem.DeleteDirectory(d_actorKnown, FileIO.DeleteDirectoryOption.ThrowIfDirectoryNonEmpty)
         Catch ex As Exception
 
         End Try
@@ -515,7 +518,8 @@ Partial Public Class visor_actores
         Dim listaArch As IO.FileInfo() = infoReader.GetFiles("*.jpg", SearchOption.TopDirectoryOnly)
 
         If listaArch.Length = 0 Then
-            ' Si no hay imágenes
+            ' Si no hay imágenes. The link may already be cached by the movie database button.
+            LINK_MOVIEDB = ""
             actualizarDatos()
         End If
 

@@ -42,10 +42,10 @@ Public Class visor_imagenes
     Private Sub images_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles images.SelectedIndexChanged
         If images.SelectedIndex = -1 Then Exit Sub
         Try
-            ' Items are the header plus the file name without extension, so removing the header
-            ' and adding ".jpg" rebuilds the path: header "S01 " and item "S01 pic" give
+            ' Items are the header plus the file name without extension, so cutting the header off
+            ' the front and adding ".jpg" rebuilds the path: header "S01 " and item "S01 pic" give
             ' CURRENT_PATH & "pic.jpg".
-            Dim f_directorioImagen As String = CURRENT_PATH & images.Text.Replace(CURRENT_HEADER, "") & ".jpg"
+            Dim f_directorioImagen As String = CURRENT_PATH & images.Text.Substring(CURRENT_HEADER.Length) & ".jpg"
             header2.Text = images.Text
             If My.Computer.FileSystem.FileExists(f_directorioImagen) Then main_imagen.Load(IO.Path.GetFullPath(f_directorioImagen))
         Catch ex As Exception
@@ -74,10 +74,10 @@ Public Class visor_imagenes
     Public Sub imagen_siguiente()
         Try
             ' Past the last item, setting SelectedIndex throws, and the catch wraps to the first
-            ' item.
+            ' item, if there is one.
             images.SelectedIndex += 1
         Catch ex As Exception
-            images.SelectedIndex = 0
+            If images.Items.Count > 0 Then images.SelectedIndex = 0
         End Try
     End Sub
 #End Region

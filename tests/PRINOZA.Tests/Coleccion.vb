@@ -30,6 +30,24 @@ Public Class Coleccion
             Assert.StartsWith("A harbor town", m.sinopsis.Text)
             CerrarPrograma(m)
         End Using
+        ' Start pressed during the download window's countdown: the countdown ticks no more.
+        Dim cuenta As New List(Of String)
+        Dim empezar As Func(Of Form, Boolean) =
+            Function(f)
+                If Not TypeOf f Is downloader Then Return False
+                Dim w As downloader = CType(f, downloader)
+                AddHandler w.tcontrol.Tick, Sub() cuenta.Add("tick")
+                Pulsar(w.btnStart)
+                If w.tcontrol.Enabled Then cuenta.Add("running")
+                Return True
+            End Function
+        Using g As New Guion(Buscar("desert"), empezar)
+            Dim m As main = AbrirPrograma(g)
+            Pulsar(m.cbAddSerie)
+            Assert.Contains("downloader", g.Ventanas)
+            Assert.Empty(cuenta)
+            CerrarPrograma(m)
+        End Using
     End Sub
 
     <Fact>
@@ -172,14 +190,21 @@ Public Class Coleccion
                 v.Close()
                 Return True
             End Function
-        Using g As New Guion(verActor)
+        Dim guardado As String
+        Using g As New Guion(verActor, verActor)
             Dim m As main = AbrirPrograma(g)
             AnadirSerie(m, "silent")
             m.ROWACTOR1 = 0
             m.detallesActor1()
+            ' A second opening shows the posters kept from the first, not fetched again.
+            guardado = Directory.GetFiles(general.d_actores, "*.jpg", SearchOption.AllDirectories).First(Function(f) f.Contains("KnownFor"))
+            File.SetLastWriteTime(guardado, New Date(2000, 1, 1))
+            m.detallesActor1()
             CerrarPrograma(m)
         End Using
-        Assert.Equal({"DEEP FIELD", "LAST SIGNAL", "SILENT ORBIT"}, conocidos.OrderBy(Function(c) c).ToArray())
+        Assert.Equal(New Date(2000, 1, 1), File.GetLastWriteTime(guardado))
+        Assert.Equal({"DEEP FIELD", "LAST SIGNAL", "SILENT ORBIT"}, conocidos.Take(3).OrderBy(Function(c) c).ToArray())
+        Assert.Equal(conocidos.Take(3), conocidos.Skip(3))
         Assert.Equal("http://www.imdb.com/name/nm9100009/", general.getLinkIMDB("Noor Aziz"))
         Assert.Equal("http://www.themoviedb.org/person/51009-noor-aziz", general.getLinkMOVIEDB("Noor Aziz"))
         Assert.Equal("http://www.imdb.com/find?q=Nobody+Known", general.getLinkIMDB("Nobody Known"))
@@ -189,8 +214,12 @@ Public Class Coleccion
     Public Sub ActualizarProgramaContraLaVersionDelFabricante()
         Using g As New Guion
             Dim m As main = AbrirPrograma(g)
+            Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
             Try
+                ' The vendor's "1.1" is read the same where the decimal separator is a comma.
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
                 m.m3d.PerformClick()
+                Threading.Thread.CurrentThread.CurrentCulture = cultura
                 Assert.Equal("You have the lastest version.", g.Mensajes.Last())
                 CambiarDato("VERSION=", "1.2")
                 g.Respuestas("New version available") = "No"
@@ -201,6 +230,7 @@ Public Class Coleccion
                 m.m3d.PerformClick()
                 Assert.Equal("Unable to contact with the server.", g.Mensajes.Last())
             Finally
+                Threading.Thread.CurrentThread.CurrentCulture = cultura
                 CambiarDato("VERSION=", "1.1")
                 CerrarPrograma(m)
             End Try
@@ -224,6 +254,9 @@ Public Class Coleccion
         Dim lista As ArrayList = b.getTitulos(general.getSourceTVDB("orbit", "es"))
         Assert.Equal({"Science-Fiction", "Science-Fiction, Comedy"}, CType(lista(1), ArrayList).Cast(Of String).ToArray())
         Assert.Equal("http://thetvdb.com/index.php?tab=series&id=80106&lid=16", CType(lista(2), ArrayList)(0))
+        ' A show with no genre listed stays in the results.
+        lista = b.getTitulos("<h1>Results - 1 series</h1>" & vbLf & "<tr><td class='odd'>1</td><td class='odd'><a href='/index.php?tab=series&amp;id=7'>Bare Show</a></td><td class='odd'>" & vbLf & "<div class='footer'>")
+        Assert.Equal({"Bare Show"}, CType(lista(0), ArrayList).Cast(Of String).ToArray())
         m.Dispose()
     End Sub
 End Class

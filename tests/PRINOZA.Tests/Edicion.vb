@@ -40,14 +40,16 @@ Public Class Edicion
                                              c.TEMPORADAS_v.SelectedIndex = 1
                                              Pulsar(c.btnAdd2)
                                              Pulsar(c.btnAdd2)
+                                             Pulsar(c.btnAdd1)
                                              Pulsar(c.btnOk)
                                          End Sub))
                 Return True
             End Function
-        Using g As New Guion(editar, Escribir("1-3"), Escribir("2"), ElegirArchivo(ficheros(0)), ElegirArchivo(ficheros(1)))
+        ' A season whose name cannot be a file name is not saved, and the user is told.
+        Using g As New Guion(editar, Escribir("1-3"), Escribir("2"), ElegirArchivo(ficheros(0)), ElegirArchivo(ficheros(1)), Escribir("Part 1/2"))
             Dim m As main = AbrirPrograma(g)
             Pulsar(m.btnChapters)
-            Assert.Equal({"Already exists a SEASON with that name."}, g.Mensajes.ToArray())
+            Assert.Equal({"Already exists a SEASON with that name.", "There was an error while performing the operation."}, g.Mensajes.ToArray())
             Assert.Equal({"SEASON 1.season", "SEASON 2.season", "SEASON 3.season"}, Directory.GetFiles(Path.Combine(d, "chapters")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
             Assert.Equal(ficheros, File.ReadAllLines(Path.Combine(d, "chapters", "SEASON 2.season")))
             Assert.Equal({"SEASON 1", "SEASON 2", "SEASON 3"}, Columna(m.lista_temporadas, 0).OrderBy(Function(s) s).ToArray())
@@ -59,6 +61,13 @@ Public Class Edicion
             Assert.Equal({"True", "False"}, Columna(m.lista_capitulos, m.cchapterexists.Index))
             CerrarPrograma(m)
         End Using
+        ' Two seasons whose names differ only in case each keep their own chapters.
+        Dim c2 As New capitulos(Path.Combine(d, "chapters") & "\")
+        c2.addLinkToSeason("Season 1", ficheros(0))
+        c2.addLinkToSeason("Season 1", ficheros(1))
+        Assert.Empty(CType(c2.CAPITULOS(c2.TEMPORADAS.IndexOf("SEASON 1")), ArrayList))
+        Assert.Equal(ficheros, CType(c2.CAPITULOS(c2.TEMPORADAS.IndexOf("Season 1")), ArrayList).Cast(Of String).ToArray())
+        c2.Dispose()
     End Sub
 
     <Fact>
@@ -80,6 +89,32 @@ Public Class Edicion
             Pulsar(m.btnEditSynopsis)
             Assert.Equal("New synopsis.", File.ReadAllText(Path.Combine(d, "synopsis.ini")))
             Assert.Equal("New synopsis.", m.sinopsis.Text)
+            CerrarPrograma(m)
+        End Using
+        ' A synopsis held open elsewhere cannot be read, nor then overwritten; one whose folder is
+        ' removed while it is edited cannot be written, and the editor stays open with a warning.
+        Dim estado As New List(Of String)
+        Dim intentar As Func(Of Form, Boolean) =
+            Function(f)
+                If Not TypeOf f Is synopsisEdit Then Return False
+                Dim s As synopsisEdit = CType(f, synopsisEdit)
+                s.BeginInvoke(New Action(Sub()
+                                             estado.Add(s.btnOk.Enabled.ToString)
+                                             If s.btnOk.Enabled Then Directory.Delete(d, True) : Pulsar(s.btnOk)
+                                             estado.Add(s.DialogResult.ToString)
+                                             Pulsar(s.btnCancel)
+                                         End Sub))
+                Return True
+            End Function
+        Using g As New Guion(intentar, intentar)
+            Dim m As main = AbrirPrograma(g)
+            Using New FileStream(Path.Combine(d, "synopsis.ini"), FileMode.Open, FileAccess.Read, FileShare.None)
+                Pulsar(m.btnEditSynopsis)
+            End Using
+            Assert.Equal("New synopsis.", File.ReadAllText(Path.Combine(d, "synopsis.ini")))
+            Pulsar(m.btnEditSynopsis)
+            Assert.Equal({"There was an error while performing the operation.", "There was an error while performing the operation."}, g.Mensajes.ToArray())
+            Assert.Equal({"False", "None", "True", "None"}, estado.ToArray())
             CerrarPrograma(m)
         End Using
     End Sub
@@ -125,6 +160,7 @@ Public Class Edicion
     <Fact>
     Public Sub FormatosDeVideoConocidos()
         Assert.True(formatos.valido(".mkv"))
+        Assert.True(formatos.valido(".h.264"))
         Assert.False(formatos.valido("mp3"))
     End Sub
 End Class

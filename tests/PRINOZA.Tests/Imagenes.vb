@@ -94,7 +94,24 @@ Public Class ImagenesDeLaSerie
             Assert.Equal(New Size(150, 225), Tamano(m.actor_preview2.BackgroundImage))
             m.detallesActor2()
             Assert.Equal(New Size(150, 225), fotoActor)
+            ' Pictures that cannot be loaded leave each actor row with its own file.
+            For i As Integer = 1 To 4
+                File.WriteAllText(m.last_d_actors & "[" & i & "] [Broken] [Nobody " & i & "].jpg", "not a picture")
+                File.Copy(CStr(m.lista_actores2.Item(m.cactors2image.Index, 0).Value), m.last_d_actors & "[9] [Copy] [Role " & i & "].jpg")
+            Next
+            m.cargar_galeria_actors(m.last_d_actors, 150, 225)
+            Assert.Equal(6, m.lista_actores2.Rows.Count)
+            For Each r As DataGridViewRow In m.lista_actores2.Rows
+                Assert.Contains(CStr(r.Cells(m.cactors2role.Index).Value).ToUpper, Path.GetFileName(CStr(r.Cells(m.cactors2image.Index).Value)).ToUpper)
+            Next
             CerrarPrograma(m)
+        End Using
+        ' With no picture in its folder, Next in the image viewer does nothing.
+        Dim vacia As String = Path.Combine(Path.GetTempPath(), "sin-imagenes")
+        Directory.CreateDirectory(vacia)
+        Using v As New visor_imagenes("POSTERS :: ", "Show", Path.Combine(vacia, "poster.png"))
+            Pulsar(v.btnNext)
+            Assert.Equal(-1, v.images.SelectedIndex)
         End Using
     End Sub
 End Class

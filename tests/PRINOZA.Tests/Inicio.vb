@@ -55,26 +55,32 @@ Public Class Inicio
     <Fact>
     Public Sub SalirConSiGuardaLasValoracionesSinVolverACargar()
         Dim d As String = CrearSerie("123", "Zeta Show")
+        Dim bloqueada As String = Path.Combine(CrearSerie("124", "Alpha Show"), "data.ini")
         SinDialogosDeInicio()
         Using g As New Guion
             Dim m As main = AbrirPrograma(g)
-            m.lista_series.Item(m.cnota.Index, 0).Value = "08 - Very Good"
+            m.lista_series.Item(m.cnota.Index, 1).Value = "08 - Very Good"
             ' Without Rated.ini a load would ask for a rating; exiting must not load again.
             File.Delete(general.f_rate_file)
             g.Respuestas("Do you want to exit?") = "Yes"
             ' File > Exit.. ends by handing the vendor's page to the desktop, which Mono refuses.
-            m.m1b.PerformClick()
-            ' In the program Mono raises Load again when the exit recreates the window; here it is
-            ' raised the same way.
+            ' The first show's data.ini is held open elsewhere: its save fails and is reported (Mono
+            ' empties the file as it refuses it), and the next show is still saved.
+            Using New FileStream(bloqueada, FileMode.Open, FileAccess.Read, FileShare.Read)
+                m.m1b.PerformClick()
+            End Using
+            ' In the program Mono raises Load again when the exit recreates the window, and
+            ' Application.Exit raises FormClosing; here they are raised the same way.
             GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {EventArgs.Empty})
-            Assert.Equal({"Do you want to exit?", "Cannot find the specified file"}, g.Mensajes.ToArray())
+            GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {New FormClosingEventArgs(CloseReason.ApplicationExitCall, False)})
+            Assert.Equal({"Do you want to exit?", "There was an error while performing the operation.", "Cannot find the specified file"}, g.Mensajes.ToArray())
             Assert.DoesNotContain("rate", g.Ventanas)
             Assert.Contains("NOTA=08 - Very Good", File.ReadAllText(Path.Combine(d, "data.ini")))
             CerrarPrograma(m)
         End Using
         Using g As New Guion
             Dim m As main = AbrirPrograma(g)
-            Assert.Equal("08 - Very Good", m.lista_series.Item(m.cnota.Index, 0).Value)
+            Assert.Equal("08 - Very Good", m.lista_series.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(m.ctitulo.Index).Value) = "Zeta Show").Cells(m.cnota.Index).Value)
             CerrarPrograma(m)
         End Using
     End Sub
