@@ -30,7 +30,7 @@ Public Class synopsisEdit
             lufa.Close()
 
         Catch ex As FileNotFoundException
-
+            ' No synopsis yet: the box starts empty.
         Catch ex As Exception
             ' A synopsis that exists but cannot be read is not overwritten with the empty box.
             btnOk.Enabled = False
