@@ -102,7 +102,7 @@ Public Class idioma
             Else
                 ' Any other value clears the saved choice. This session switches to English, and
                 ' the next start detects the system language.
-                If File.Exists(f_forzar_idioma) Then My.Computer.FileSystem.DeleteFile(f_forzar_idioma)
+                If My.Computer.FileSystem.FileExists(f_forzar_idioma) Then My.Computer.FileSystem.DeleteFile(f_forzar_idioma)
                 idioma_general = "EN"
             End If
 

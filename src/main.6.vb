@@ -395,7 +395,8 @@ Partial Public Class main
                     escribidor.Write(IO.Path.GetFileName(dImagen.FileName))
                     escribidor.Close()
                     ' A poster picked in another folder is copied into this one, where its name is read.
-                    If Not My.Computer.FileSystem.FileExists(dir_poster & IO.Path.GetFileName(dImagen.FileName)) Then My.Computer.FileSystem.CopyFile(dImagen.FileName, dir_poster & IO.Path.GetFileName(dImagen.FileName))
+                    Dim copia As String = dir_poster & IO.Path.GetFileName(dImagen.FileName)
+                    If Not My.Computer.FileSystem.FileExists(copia) Then My.Computer.FileSystem.CopyFile(dImagen.FileName, copia)
                     ' Tag must hold the full path, because clicking the preview opens Tag and
                     ' setPosterRandom takes its folder from it.
                     serie_preview.Tag = dImagen.FileName
