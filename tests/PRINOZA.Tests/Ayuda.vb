@@ -260,8 +260,16 @@ Public Class Guion
         Next
     End Sub
 
+    ''' <summary>
+    ''' Also disposes the closed windows it answered, which the program leaves to the collector: Mono's
+    ''' engine-less WebBrowser, when finalized, unloads every browser not yet shown, and a main window
+    ''' built meanwhile then fails as it hides its own. Here no window is being built.
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         reloj.Stop()
         reloj.Dispose()
+        For Each f As Form In atendidas
+            If Not f.Visible Then f.Dispose()
+        Next
     End Sub
 End Class
