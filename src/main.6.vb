@@ -397,12 +397,12 @@ Partial Public Class main
                     ' A poster picked in another folder is copied into this one, where its name is read.
                     Dim copia As String = dir_poster & IO.Path.GetFileName(dImagen.FileName)
                     If Not My.Computer.FileSystem.FileExists(copia) Then My.Computer.FileSystem.CopyFile(dImagen.FileName, copia)
-                    ' Tag must hold the full path, because clicking the preview opens Tag and
-                    ' setPosterRandom takes its folder from it.
-                    serie_preview.Tag = dImagen.FileName
+                    ' Tag must hold the full path of the copy, because clicking the preview opens
+                    ' Tag and setPoster and setPosterRandom take the posters folder from it.
+                    serie_preview.Tag = copia
                     ' The PictureBox only serves to load the file into an Image.
                     Dim imagen As New PictureBox            '-> Mostramos la imagen
-                    imagen.Load(IO.Path.GetFullPath(dImagen.FileName))
+                    imagen.Load(IO.Path.GetFullPath(copia))
                     serie_preview.BackgroundImage = imagen.Image
                     TBC1.SelectedIndex = 0
                 End If
