@@ -16,7 +16,7 @@ Public Class buscador
         idioma.traducirGUI(h2.Text)
         idioma.traducirGUI(cbBuscar.GlowText)
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub buscador_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Setting SelectedIndex raises SelectedIndexChanged, which searches only if the title box
         ' already has text.
         If idioma.getIdiomaGeneral = "ES" Then
@@ -31,7 +31,7 @@ Public Class buscador
             buscar()
         End If
     End Sub
-    Private Sub idioma_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles idiomas.SelectedIndexChanged
+    Private Sub idiomas_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles idiomas.SelectedIndexChanged
         titulos.Items.Clear()
         generos.Items.Clear()
         enlaces.Items.Clear()

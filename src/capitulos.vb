@@ -420,7 +420,7 @@ Public Class capitulos
         tcontrol.Enabled = True
     End Sub
 
-    Private Sub l_SEASONS_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEMPORADAS_v.SelectedIndexChanged
+    Private Sub TEMPORADAS_v_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEMPORADAS_v.SelectedIndexChanged
         Try
             Dim i1 As Integer = TEMPORADAS_v.SelectedIndex
             CAPITULOS_v.Items.Clear()

@@ -20,7 +20,7 @@ Public Class license
         '
     End Sub
 
-    Private Sub licencia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub license_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         tcontrol.Enabled = True
         ' The decline option starts checked, so Accept stays disabled until the user picks the
         ' accept option.
@@ -45,7 +45,7 @@ Public Class license
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles logo.Click
+    Private Sub logo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles logo.Click
         general.visitarPortfolio()
     End Sub
 

@@ -121,7 +121,7 @@ Partial Public Class main
     ''' Saves the season list edited in the capitulos dialog as one ".season" file per season under
     ''' the show's "chapters" folder, and refills both lists.
     ''' </summary>
-    Private Sub btnSelectPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChapters.Click
+    Private Sub btnChapters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChapters.Click
         panelConfigOFF()
         If OCUPADO = True Then Exit Sub
 
@@ -346,7 +346,7 @@ Partial Public Class main
 
 #Region "Borrar todo"
 
-    Private Sub ColorButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove2.Click
+    Private Sub btnRemove2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove2.Click
         panelConfigOFF()
         If OCUPADO = True Then Exit Sub
         If lista_series.Rows.Count = 0 Then

@@ -602,17 +602,17 @@ Partial Public Class main
         moduloCreditos()
     End Sub
 
-    Private Sub SalirDelProgramaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m1b.Click
+    Private Sub m1b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m1b.Click
         ' The config panel is closed before the form closes.
         panelConfigOFF()
         Close()
     End Sub
 
-    Private Sub OpcionesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m2.Click
+    Private Sub m2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m2.Click
         panelConfig()
     End Sub
 
-    Private Sub GalvariaInteractiveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m3e.Click
+    Private Sub m3e_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m3e.Click
         moduloCreditos()
     End Sub
 
@@ -633,7 +633,7 @@ Partial Public Class main
         visitarWebPrograma()
     End Sub
 
-    Private Sub UpdateProgramToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m3d.Click
+    Private Sub m3d_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m3d.Click
         panelConfigOFF()
         actualizar(True)
     End Sub

@@ -39,15 +39,15 @@ Public Class textinput
         If valor.Text <> "" Then DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub nombre_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles valor.GotFocus
+    Private Sub valor_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles valor.GotFocus
         valor.BackColor = Color.Azure
     End Sub
 
-    Private Sub nombre_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles valor.LostFocus
+    Private Sub valor_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles valor.LostFocus
         valor.BackColor = Color.Lavender
     End Sub
 
-    Private Sub nombre_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles valor.KeyDown
+    Private Sub valor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles valor.KeyDown
         If e.KeyCode = Keys.Enter Then
             If valor.Text <> "" Then
                 aceptar()

@@ -68,7 +68,7 @@ Partial Public Class visor_actores
         cargarImagen("serie")
     End Sub
 
-    Private Sub roles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles roles.SelectedIndexChanged, roles.SelectedIndexChanged
+    Private Sub roles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles roles.SelectedIndexChanged
         cargarImagen("role")
     End Sub
 
@@ -112,7 +112,7 @@ Partial Public Class visor_actores
         OCUPADO = False
     End Sub
 
-    Private Sub findInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles infoInternet.Click
+    Private Sub infoInternet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles infoInternet.Click
         buscarInfoInternet(actor_name.Text)
     End Sub
 
