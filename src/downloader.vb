@@ -242,9 +242,9 @@ Public Class downloader
                 End If
             End If
 
-            Dim pp As String = general.descargarImagen(poster, nombre_poster)
-            If My.Computer.FileSystem.FileExists(pp) Then
-                preview.Load(IO.Path.GetFullPath(pp))
+            Dim ruta_poster As String = general.descargarImagen(poster, nombre_poster)
+            If My.Computer.FileSystem.FileExists(ruta_poster) Then
+                preview.Load(IO.Path.GetFullPath(ruta_poster))
             End If
 
 eval_posters:
@@ -286,9 +286,9 @@ eval_posters:
                 End If
             End If
 
-            Dim BB_ As String = general.descargarImagen(banner, nombre_banner)
-            If My.Computer.FileSystem.FileExists(BB_) Then
-                preview.Load(IO.Path.GetFullPath(BB_))
+            Dim ruta_banner As String = general.descargarImagen(banner, nombre_banner)
+            If My.Computer.FileSystem.FileExists(ruta_banner) Then
+                preview.Load(IO.Path.GetFullPath(ruta_banner))
             End If
 
 eval_banners:
@@ -340,9 +340,9 @@ eval_banners:
 
             End If
 
-            Dim FA_ As String = general.descargarImagen(FA, nombre_fa)
-            If My.Computer.FileSystem.FileExists(FA_) Then
-                preview.Load(IO.Path.GetFullPath(FA_))
+            Dim ruta_fanart As String = general.descargarImagen(FA, nombre_fa)
+            If My.Computer.FileSystem.FileExists(ruta_fanart) Then
+                preview.Load(IO.Path.GetFullPath(ruta_fanart))
             End If
 
 eval_fanart:

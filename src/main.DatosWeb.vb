@@ -123,9 +123,8 @@ Partial Public Class main
 
                 End Try
                 If (hay_banners Or hay_fanart Or hay_posters Or hay_actores) Then
-                    ' This local shadows the timer field, which is why the timer is reached
-                    ' through Me. The timer is put back to its earlier state, not forced on.
-                    Dim tcontrol As Boolean = Me.tcontrol.Enabled
+                    ' The timer is put back to its earlier state, not forced on.
+                    Dim antes As Boolean = Me.tcontrol.Enabled
                     Me.tcontrol.Enabled = False
                     panel_estado_main.Visible = True
                     barra_estado_main.Value = 0
@@ -138,7 +137,7 @@ Partial Public Class main
                     fdown.ShowDialog()
                     panel_estado_main.Visible = False
                     Application.DoEvents()
-                    Me.tcontrol.Enabled = tcontrol
+                    Me.tcontrol.Enabled = antes
                 End If
                 ' Reloads the selected series whenever the user confirmed, even if nothing was
                 ' downloaded.

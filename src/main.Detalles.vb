@@ -449,12 +449,12 @@ Partial Public Class main
                 'Cargo todos los capitulos
                 Try
                     ' Encoding.Default is used unless a byte order mark says otherwise.
-                    Dim reader_actores As New System.IO.StreamReader(Arc.FullName, System.Text.Encoding.Default, True)
-                    Do While Not reader_actores.EndOfStream
-                        Dim ruta As String = reader_actores.ReadLine()
+                    Dim lector_temporada As New System.IO.StreamReader(Arc.FullName, System.Text.Encoding.Default, True)
+                    Do While Not lector_temporada.EndOfStream
+                        Dim ruta As String = lector_temporada.ReadLine()
                         total_capitulos += 1
                     Loop
-                    reader_actores.Close()
+                    lector_temporada.Close()
                 Catch ex As Exception
                 End Try
                 lista_capitulos.Tag = total_capitulos
@@ -488,9 +488,9 @@ Partial Public Class main
 
                 'Cargo todos los capitulos
                 Try
-                    Dim reader_actores As New System.IO.StreamReader(path_season, System.Text.Encoding.Default, True)
-                    Do While Not reader_actores.EndOfStream
-                        Dim ruta As String = reader_actores.ReadLine()
+                    Dim lector_temporada As New System.IO.StreamReader(path_season, System.Text.Encoding.Default, True)
+                    Do While Not lector_temporada.EndOfStream
+                        Dim ruta As String = lector_temporada.ReadLine()
                         Dim fileName As String = Path.GetFileNameWithoutExtension(ruta)
                         ' The row is added first, and its index is taken as the last row, before
                         ' the cells are filled.
@@ -504,29 +504,29 @@ Partial Public Class main
                             lista_capitulos(cchapterpath.Index, index).Value = ruta
                             lista_capitulos(cchapterexists.Index, index).Value = "True"
 
-                            Dim cellStyle6 As New DataGridViewCellStyle()
-                            cellStyle6.SelectionBackColor = Color.White
-                            cellStyle6.SelectionForeColor = Color.Green
-                            cellStyle6.BackColor = Color.White
-                            cellStyle6.ForeColor = Color.Green
-                            lista_capitulos(cchapterexists.Index, index).Style = cellStyle6
+                            Dim celda_estilo As New DataGridViewCellStyle()
+                            celda_estilo.SelectionBackColor = Color.White
+                            celda_estilo.SelectionForeColor = Color.Green
+                            celda_estilo.BackColor = Color.White
+                            celda_estilo.ForeColor = Color.Green
+                            lista_capitulos(cchapterexists.Index, index).Style = celda_estilo
 
                         Else
                             lista_capitulos(cchapter.Index, index).Value = fileName
                             lista_capitulos(cchapterpath.Index, index).Value = ruta
                             lista_capitulos(cchapterexists.Index, index).Value = "False"
 
-                            Dim cellStyle6 As New DataGridViewCellStyle()
-                            cellStyle6.SelectionBackColor = Color.White
-                            cellStyle6.SelectionForeColor = Color.Red
-                            cellStyle6.BackColor = Color.White
-                            cellStyle6.ForeColor = Color.Red
-                            lista_capitulos(cchapterexists.Index, index).Style = cellStyle6
+                            Dim celda_estilo As New DataGridViewCellStyle()
+                            celda_estilo.SelectionBackColor = Color.White
+                            celda_estilo.SelectionForeColor = Color.Red
+                            celda_estilo.BackColor = Color.White
+                            celda_estilo.ForeColor = Color.Red
+                            lista_capitulos(cchapterexists.Index, index).Style = celda_estilo
 
                         End If
 
                     Loop
-                    reader_actores.Close()
+                    lector_temporada.Close()
                 Catch ex As Exception
                 End Try
             End If

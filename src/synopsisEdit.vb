@@ -24,10 +24,10 @@ Public Class synopsisEdit
 
             ' True lets a byte order mark choose the encoding; without one the system ANSI code
             ' page is used, matching what guardarDatos writes.
-            Dim lufa As New StreamReader(fSynopsis, System.Text.Encoding.Default, True)
+            Dim lector As New StreamReader(fSynopsis, System.Text.Encoding.Default, True)
 
-            synopsis.Text = lufa.ReadToEnd
-            lufa.Close()
+            synopsis.Text = lector.ReadToEnd
+            lector.Close()
 
         Catch ex As FileNotFoundException
             ' No synopsis yet: the box starts empty.
@@ -40,10 +40,10 @@ Public Class synopsisEdit
     Public Function guardarDatos() As Boolean
         Try
             ' False truncates the file instead of appending to it.
-            Dim lufa As New StreamWriter(fSynopsis, False, System.Text.Encoding.Default)
+            Dim escritor As New StreamWriter(fSynopsis, False, System.Text.Encoding.Default)
 
-            lufa.Write(synopsis.Text)
-            lufa.Close()
+            escritor.Write(synopsis.Text)
+            escritor.Close()
             Return True
         Catch ex As Exception
             MsgBox(idioma.traducir("There was an error while performing the operation."), MsgBoxStyle.Exclamation, idioma.traducir("Warning"))

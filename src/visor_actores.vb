@@ -451,17 +451,17 @@ Partial Public Class visor_actores
         Try
             ' The result is rounded to an Integer, so 1 of 3 gives 33 and 2 of 3 gives 67. A max
             ' of 0 makes the conversion throw, and the status text stays unchanged.
-            Dim porentaje As Integer = (min * 100) / max
+            Dim porcentaje As Integer = (min * 100) / max
             ' Above 100 means min exceeded max, so the raw count is shown instead of a percentage.
-            If porentaje <= 100 Then
-                estado.Text = "  " & traducir("Loading data") & " (" & porentaje & "%).."
+            If porcentaje <= 100 Then
+                estado.Text = "  " & traducir("Loading data") & " (" & porcentaje & "%).."
             Else
                 estado.Text = "  " & traducir("Loading data") & " (" & min & "/" & max & ").."
             End If
 
             ' Messages are pumped only on even percentages, which keeps the window responsive
             ' without doing it on every call.
-            If porentaje Mod 2 = 0 Then Application.DoEvents()
+            If porcentaje Mod 2 = 0 Then Application.DoEvents()
 
         Catch ex As Exception
 
