@@ -103,8 +103,7 @@ Public Class general
             Call panelChangeLogs()
             Try
                 crearDirs()
-                Dim path As String = f_log_control
-                Dim file As New StreamWriter(path, False, Encoding.Default)
+                Dim file As New StreamWriter(f_log_control, False, Encoding.Default)
                 file.WriteLine(Date.Now) 'Actualizamos la fecha
                 file.Close()
             Catch ex As Exception
@@ -235,7 +234,7 @@ Public Class general
     ''' gives "0042".
     ''' </summary>
     Public Shared Function getId(ByVal id As String, Optional ByVal max As Integer = 4) As String
-        Do While id.ToString.Length < max
+        Do While id.Length < max
             id = "0" & id
         Loop
         Return id
@@ -259,7 +258,6 @@ Public Class general
         nombre_actor = nombre_actor.Replace(" ", "+") 'preparamos el texto
 
         Try
-            Dim bien As Boolean = False
             Dim url As String = "http://www.google.com/search?q=" & nombre_actor & "+imdb"
             'Buscamos en imdb
             Dim texto As New RichTextBox
@@ -324,7 +322,6 @@ fb:             If cad.StartsWith("http://www.imdb.com/name/") Then Return cad
         Dim busq As String = ""
         Dim cad As String = "" 'cadena a almacenar en el fichero.
         Try
-            Dim bien As Boolean = False
             busq = "http://www.themoviedb.org/search/person?query=" & nombre_actor.Replace(" ", "%20") & "&movie_page=&movie_collection_page=&person_page=&company_page=&keyword_page=&list_page=&active=0"
             'Buscamos en themoviedb
             Dim texto As New RichTextBox

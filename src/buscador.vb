@@ -81,9 +81,9 @@ Public Class buscador
                 Dim lista As ArrayList = getTitulos(codigo.Text)
                 ' These locals hide the form's list boxes inside this block, which is why the adds
                 ' below go through Me.
-                Dim titulos As ArrayList = CType(lista(0), ArrayList)
-                Dim generos As ArrayList = CType(lista(1), ArrayList)
-                Dim enlaces As ArrayList = CType(lista(2), ArrayList)
+                Dim titulos As ArrayList = lista(0)
+                Dim generos As ArrayList = lista(1)
+                Dim enlaces As ArrayList = lista(2)
                 For Each s As String In titulos
                     Me.titulos.Items.Add(s)
                 Next

@@ -175,7 +175,7 @@ Partial Public Class main
             ' "...&id=123&lid=7" gives "123". With neither marker the split has one piece, d1(1)
             ' throws and id stays empty.
             paso1 = enlace_busqueda.Replace("&id=", "·").Replace("&lid=", "·")
-            d1 = paso1.Split(CChar("·"))
+            d1 = paso1.Split("·"c)
             id = d1(1)
         Catch ex As Exception
             id = ""
@@ -208,7 +208,7 @@ Partial Public Class main
                 '/////////////////////////////////////////////////////////
                 'Aqui empieza esto a enredarse bastante, evitemos errores
                 '/////////////////////////////////////////////////////////
-                Dim cad() As String = enlaceori.Split(CChar("·"))
+                Dim cad() As String = enlaceori.Split("·"c)
                 If cad.Length > 3 Then
 
                     ' These RichTextBoxes are never shown; they are only used to split text into
@@ -227,14 +227,14 @@ Partial Public Class main
                     paso.Text = paso.Text.Replace("</div>", "·")
                     ' d2(1) is the text after the first "</h1>" up to the next "</h1>" or
                     ' "</div>", and it is stored as the synopsis.
-                    Dim d2() As String = paso.Text.Split(CChar("·"))
+                    Dim d2() As String = paso.Text.Split("·"c)
 
                     '/////////////////////////////////////////////////////////
                     'Fecha
                     '/////////////////////////////////////////////////////////
                     paso2.Text = paso2.Text.Replace("align='right'>", "·")
                     paso2.Text = paso2.Text.Replace("</td>", "·")
-                    Dim d5() As String = paso2.Text.Split(CChar("·"))
+                    Dim d5() As String = paso2.Text.Split("·"c)
                     ' d5(3) is expected to hold the start date as month name, day and year. Commas
                     ' become spaces and double spaces are collapsed, so a single-space split gives
                     ' month, day and year in d6(0), d6(1) and d6(2).
@@ -242,7 +242,7 @@ Partial Public Class main
                     Do While fecha.Contains("  ")
                         fecha = fecha.Replace("  ", " ")
                     Loop
-                    Dim d6() As String = fecha.Split(CChar(" "))
+                    Dim d6() As String = fecha.Split(" "c)
                     dia = d6(1)
                     mes = d6(0).ToLower
                     ano = d6(2)
@@ -281,7 +281,7 @@ Partial Public Class main
                         If tmenor.Contains("seasonlink") Then
                             tmenor = tmenor.Replace("'>", "·")
                             tmenor = tmenor.Replace("</a> ", "·")
-                            ctemp = tmenor.Split(CChar("·"))
+                            ctemp = tmenor.Split("·"c)
                             For Each cini In ctemp
                                 If IsNumeric(cini) Then
                                     nTemporadas += 1
@@ -301,7 +301,7 @@ Partial Public Class main
                     For Each base In pasoch.Lines
                         If base.Contains("background-image: url(/") Then
                             base = base.Replace("background-image: url(/", "·").Replace(")'>", "·")
-                            Dim bases() As String = base.Split(CChar("·"))
+                            Dim bases() As String = base.Split("·"c)
                             Dim dir As String = "http://thetvdb.com/" + bases(1)
                             If dir.Contains(".jpg") Then
                                 getImagenPrincipal(dir, id, td._1_TITULO)
@@ -425,7 +425,7 @@ Partial Public Class main
             If base.Contains("view full size") And base.Contains("banners/graphical/") Then
                 base = base.Replace("<a href='", "·")
                 base = base.Replace("' target", "·")
-                Dim bases() As String = base.Split(CChar("·"))
+                Dim bases() As String = base.Split("·"c)
                 Dim dir As String = ""
                 ' At least three pieces means both "<a href='" and "' target" were on the line,
                 ' and bases(1) is the link between them.
@@ -451,7 +451,7 @@ Partial Public Class main
             If base.Contains("view full size") And base.Contains("banners/fanart/") Then
                 base = base.Replace("<a href='", "·")
                 base = base.Replace("' target", "·")
-                Dim bases() As String = base.Split(CChar("·"))
+                Dim bases() As String = base.Split("·"c)
                 Dim dir As String = ""
                 If bases.Length >= 3 Then
                     dir = "http://thetvdb.com/" + bases(1)
@@ -474,7 +474,7 @@ Partial Public Class main
             If base.Contains("view full size") And base.Contains("banners/posters/") Then
                 base = base.Replace("<a href='", "·")
                 base = base.Replace("' target", "·")
-                Dim bases() As String = base.Split(CChar("·"))
+                Dim bases() As String = base.Split("·"c)
                 Dim dir As String = ""
                 If bases.Length >= 3 Then
                     dir = "http://thetvdb.com/" + bases(1)
@@ -505,7 +505,7 @@ Partial Public Class main
             If linea.Contains("name='name' size='20' value='") Then
                 linea = linea.Replace("name='name' size='20' value='", "·")
                 linea = linea.Replace("'>", "·")
-                Dim d1() As String = linea.Split(CChar("·"))
+                Dim d1() As String = linea.Split("·"c)
                 If d1.Length >= 3 Then
                     lista1.Add(d1(1))
                 End If
@@ -513,7 +513,7 @@ Partial Public Class main
             If linea.Contains("name='role' size='20' value='") Then
                 linea = linea.Replace("name='role' size='20' value='", "·")
                 linea = linea.Replace("'>", "·")
-                Dim d1() As String = linea.Split(CChar("·"))
+                Dim d1() As String = linea.Split("·"c)
                 If d1.Length >= 3 Then
                     Dim rol As String = d1(1)
                     ' Slashes and commas get one space after them and dots become spaces, so
@@ -538,7 +538,7 @@ Partial Public Class main
             If linea.Contains("<img src='/banners/_cache/actors/") Then
                 linea = linea.Replace("<img src='/", "·")
                 linea = linea.Replace("' class='banner'", "·")
-                Dim d1() As String = linea.Split(CChar("·"))
+                Dim d1() As String = linea.Split("·"c)
                 Dim dir As String = ""
                 If d1.Length >= 3 Then
                     dir = "http://thetvdb.com/" + d1(1)

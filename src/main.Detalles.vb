@@ -369,9 +369,8 @@ Partial Public Class main
             If (ROWACTOR2 = -1) Then Exit Sub
 
             Try
-                Dim link As String = ""
                 Dim Actor_Name As String = lista_actores2(cactors2name.Index, ROWACTOR2).Value
-                If (link = "") Then link = getLinkIMDB(Actor_Name)
+                Dim link As String = getLinkIMDB(Actor_Name)
                 ' Process.Start hands the link to the shell. Any failure, including an empty link,
                 ' is swallowed.
                 Process.Start(link)
@@ -382,9 +381,8 @@ Partial Public Class main
             If (ROWACTOR1 = -1) Then Exit Sub
 
             Try
-                Dim link As String = ""
                 Dim Actor_Name As String = lista_actores1(cactors1name.Index, ROWACTOR1).Value
-                If (link = "") Then link = getLinkIMDB(Actor_Name)
+                Dim link As String = getLinkIMDB(Actor_Name)
                 Process.Start(link)
             Catch ex As Exception
             End Try
@@ -451,7 +449,7 @@ Partial Public Class main
                     ' Encoding.Default is used unless a byte order mark says otherwise.
                     Dim lector_temporada As New System.IO.StreamReader(Arc.FullName, System.Text.Encoding.Default, True)
                     Do While Not lector_temporada.EndOfStream
-                        Dim ruta As String = lector_temporada.ReadLine()
+                        lector_temporada.ReadLine()
                         total_capitulos += 1
                     Loop
                     lector_temporada.Close()
@@ -567,9 +565,7 @@ Partial Public Class main
         Dim SelColor As Color = Color.Black
         Dim back As Color = Color.White
         Dim backalt As Color = Color.WhiteSmoke
-        Dim ForzeColor As Color = Color.FromArgb(122, 184, 0)
         Dim actBack As Color = Color.FromArgb(192, 192, 255)
-        Dim actFore As Color = Color.FromArgb(80, 65, 150)
 
         Estilo_Positivo.BackColor = back
         Estilo_Positivo.ForeColor = SelColor

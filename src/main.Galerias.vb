@@ -564,8 +564,7 @@ Partial Public Class main
                 TBC1.SelectedIndex = 0
                 TBC2.SelectedIndex = 0
 
-                Dim n_datos As New t_datos
-                n_datos = getDatos(nv_serie.TITULO_FINAL, nv_serie.GENERO_FINAL, nv_serie.ENLACE_FINAL)
+                Dim n_datos As t_datos = getDatos(nv_serie.TITULO_FINAL, nv_serie.GENERO_FINAL, nv_serie.ENLACE_FINAL)
 
                 ' An empty ID means getDatos returned nothing. The Else branch tells a duplicate
                 ' apart from a missing title or a missing connection.

@@ -424,7 +424,6 @@ Partial Public Class main
             Dim fila As String = "POSTERS :: "
             ' The title comes from the selected series row, not from the poster path.
             Dim serie As String = lista_series(ctitulo.Index, ROWSERIE).Value
-            Dim path As String = IO.Path.GetDirectoryName(ruta_imagen)
             panelConfigOFF()
             Dim poster As New visor_imagenes(fila, serie, ruta_imagen)
             poster.ShowDialog()
@@ -461,7 +460,6 @@ Partial Public Class main
             ' borrarPreviewActor.
             If My.Computer.FileSystem.FileExists(path_imagen) And path_imagen.ToLower.Contains(".jpg") Then
                 Dim iFoto As New PictureBox
-                Dim imagen As New PictureBox
                 iFoto.Load(IO.Path.GetFullPath(path_imagen))
                 actor_preview1.BackgroundImage = iFoto.Image
                 actor_preview2.BackgroundImage = iFoto.Image
@@ -487,7 +485,6 @@ Partial Public Class main
             ' In lista_actores2 the image cell holds a single path, not a "·" list.
             If My.Computer.FileSystem.FileExists(paquete_imagenes) And paquete_imagenes.ToLower.Contains(".jpg") Then
                 Dim iFoto As New PictureBox
-                Dim imagen As New PictureBox
                 iFoto.Load(IO.Path.GetFullPath(paquete_imagenes))
                 actor_preview1.BackgroundImage = iFoto.Image
                 actor_preview2.BackgroundImage = iFoto.Image
@@ -542,7 +539,6 @@ Partial Public Class main
 
 
     Sub seleccionar_serie_lista1(Optional ByVal forzarFila As Integer = -1)
-        Dim fotoTemp As New PictureBox
         ' A forced row beyond the last row is ignored and the current ROWSERIE is kept.
         If forzarFila <> -1 And forzarFila <= lista_series.RowCount - 1 Then ROWSERIE = forzarFila
         Dim ruta_serie As String = ""
@@ -597,9 +593,7 @@ Partial Public Class main
                     noPoster.Visible = False
                 Else
                     serie_preview.Tag = ""
-                    ' fotoTemp never loads a file, so its Image is Nothing and this clears the
-                    ' background.
-                    serie_preview.BackgroundImage = fotoTemp.Image
+                    serie_preview.BackgroundImage = Nothing
                     serie_preview.BackgroundImageLayout = ImageLayout.Stretch
                     noPoster.Visible = True
                     If nombre_serie <> "" Then noPoster.Text = nombre_serie Else noPoster.Text = "No poster"
@@ -610,7 +604,7 @@ Partial Public Class main
             End If
         Catch ex As Exception
             serie_preview.Tag = ""
-            serie_preview.BackgroundImage = fotoTemp.Image
+            serie_preview.BackgroundImage = Nothing
             serie_preview.BackgroundImageLayout = ImageLayout.Stretch
             noPoster.Visible = True
             If nombre_serie <> "" Then noPoster.Text = nombre_serie Else noPoster.Text = "No poster"

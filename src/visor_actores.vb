@@ -315,8 +315,6 @@ Partial Public Class visor_actores
     End Sub
 
     Sub getActorData(ByVal enlace_moviedb As String, ByVal nombre_actor As String)
-        Dim ultimo_path As String = ""
-        Dim contador_general As Integer = 0
         Dim contador_real As Integer = 0
 
         panel_estado_posters.Visible = True
@@ -324,7 +322,6 @@ Partial Public Class visor_actores
 
         Try
 
-            Dim busqueda As Boolean = False
             Dim html As New RichTextBox
             html.Text = getSource(enlace_moviedb)
             html.Text = html.Text.Replace("""", "'")

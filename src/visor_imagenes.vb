@@ -49,8 +49,7 @@ Public Class visor_imagenes
             header2.Text = images.Text
             If My.Computer.FileSystem.FileExists(f_directorioImagen) Then main_imagen.Load(IO.Path.GetFullPath(f_directorioImagen))
         Catch ex As Exception
-            Dim defaultI2 As New PictureBox
-            main_imagen.Image = defaultI2.Image
+            main_imagen.Image = Nothing
         End Try
     End Sub
     Private Sub btnPrev_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrev.Click
