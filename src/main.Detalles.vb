@@ -478,7 +478,7 @@ Partial Public Class main
         Try
             ' If ROWTEMPORADA is outside the grid, this throws, and the chapter list stays empty.
             ' updateContadores still runs after the Try.
-            Dim selected_season As String = lista_temporadas(0, ROWTEMPORADA).Value
+            Dim selected_season As String = lista_temporadas(cseason.Index, ROWTEMPORADA).Value
             Dim carpeta_txt As String = CURRENT_DIR & "chapters\"
             My.Computer.FileSystem.CreateDirectory(carpeta_txt)
             Dim path_season As String = carpeta_txt & selected_season & ".season"
