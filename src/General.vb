@@ -380,7 +380,7 @@ fb:             If cad.StartsWith("http://www.themoviedb.org/person/") Then Retu
         MsgBox("Unable to connect with the server at this time, there is not network connection.", MsgBoxStyle.Exclamation, "Warning")
     End Sub
     Public Shared Function getSource(ByVal direccion As String) As String
-        Dim a As String = "" 'resultado a retornar
+        Dim resultado As String = ""
         ' Returns "" when offline or on any error, so callers cannot tell an empty page from a
         ' failure.
         If My.Computer.Network.IsAvailable Then
@@ -388,16 +388,16 @@ fb:             If cad.StartsWith("http://www.themoviedb.org/person/") Then Retu
                 Dim request As WebRequest = WebRequest.Create(direccion)
                 Dim response As WebResponse = request.GetResponse
                 Dim reader As New StreamReader(response.GetResponseStream)
-                a = reader.ReadToEnd
+                resultado = reader.ReadToEnd
                 reader.Close()
             Catch ex As Exception
 
             End Try
         End If
-        Return a
+        Return resultado
     End Function
     Public Shared Function getSourceTVDB(ByVal termino As String, ByVal language As String) As String
-        Dim a As String = ""
+        Dim resultado As String = ""
         If My.Computer.Network.IsAvailable Then
             Try
                 Dim url As String = ""
@@ -417,13 +417,13 @@ fb:             If cad.StartsWith("http://www.themoviedb.org/person/") Then Retu
                 Dim request As WebRequest = WebRequest.Create(url)
                 Dim response As WebResponse = request.GetResponse
                 Dim reader As New StreamReader(response.GetResponseStream)
-                a = reader.ReadToEnd
+                resultado = reader.ReadToEnd
                 reader.Close()
             Catch ex As Exception
 
             End Try
         End If
-        Return a
+        Return resultado
     End Function
     ''' <summary>
     ''' Only the folder of destino is used; its file name is discarded. Numbering starts at the
@@ -485,26 +485,26 @@ fb:             If cad.StartsWith("http://www.themoviedb.org/person/") Then Retu
         quitarSignos(role_actor)
         normalizar(nombre_actor)
         normalizar(role_actor)
-        Dim a As String = ""
-        Dim n As String = ""
-        Dim p As String = ""
-        Dim pusoy As Boolean = False
+        Dim patron As String = ""
+        Dim nombre_archivo As String = ""
+        Dim ruta As String = ""
+        Dim encontrado As Boolean = False
 
         For Each fi As FileInfo In rgFiles
-            a = "[" & nombre_actor & "] [" & role_actor & "]"
-            n = IO.Path.GetFileName(fi.FullName)
-            p = fi.FullName
-            a = a.ToLower
-            n = n.ToLower
+            patron = "[" & nombre_actor & "] [" & role_actor & "]"
+            nombre_archivo = IO.Path.GetFileName(fi.FullName)
+            ruta = fi.FullName
+            patron = patron.ToLower
+            nombre_archivo = nombre_archivo.ToLower
             ' This is a substring match on the lowercased names, and the first matching file wins.
-            If n.Contains(a) Then
-                pusoy = True
+            If nombre_archivo.Contains(patron) Then
+                encontrado = True
                 GoTo fi
             End If
         Next
 fi:
-        If pusoy Then
-            destino = p
+        If encontrado Then
+            destino = ruta
         Else
             destino = directorio & "[" & getId(num) & "] [" & nombre_actor & "] [" & role_actor & "].jpg" 'nombre actor [nombre rol].jpg
         End If

@@ -103,28 +103,28 @@ Public Class capitulos
     End Sub
 
     'Añadir link
-    Public Sub addLinkToSeason(ByVal n1 As String, ByVal link As String)
+    Public Sub addLinkToSeason(ByVal season_name As String, ByVal link As String)
         Try
             ' An unknown season is created holding this link, so links can be added before their
             ' season. A link already in the season is ignored.
-            If TEMPORADAS.Contains(n1) Then
+            If TEMPORADAS.Contains(season_name) Then
                 Dim temp As String = ""
                 For i1 As Integer = 0 To TEMPORADAS.Count - 1
                     temp = TEMPORADAS(i1).ToString
-                    If n1 = temp Then
-                        Dim A As ArrayList = CAPITULOS(i1)
-                        If Not A.Contains(link) Then
-                            A.Add(link)
+                    If season_name = temp Then
+                        Dim links As ArrayList = CAPITULOS(i1)
+                        If Not links.Contains(link) Then
+                            links.Add(link)
                             ' Puts the updated list back at the same index so CAPITULOS stays
                             ' aligned with TEMPORADAS.
                             CAPITULOS.RemoveAt(i1)
-                            CAPITULOS.Insert(i1, A)
+                            CAPITULOS.Insert(i1, links)
                         End If
                         Exit For
                     End If
                 Next
             Else
-                Me.addNewSeason(n1, link)
+                Me.addNewSeason(season_name, link)
             End If
         Catch ex As Exception
         End Try
@@ -318,10 +318,10 @@ Public Class capitulos
             Dim i1 As Integer = TEMPORADAS_v.SelectedIndex
             CAPITULOS_v.Items.Clear()
 
-            Dim A As New ArrayList
+            Dim links As New ArrayList
             ' The season keeps its slot and gets a new empty list, so the indexes stay aligned.
             CAPITULOS.RemoveAt(i1)
-            CAPITULOS.Insert(i1, A)
+            CAPITULOS.Insert(i1, links)
         End If
 
     End Sub

@@ -407,17 +407,17 @@ Partial Public Class main
                                     ' "TITULO=A=B", or one whose value holds "·", gives more than
                                     ' two pieces and is ignored. Keys match regardless of case.
                                     lectura = lectura.Replace("=", "·")
-                                    Dim ulti() As String = lectura.Split("·")
+                                    Dim partes() As String = lectura.Split("·")
 
-                                    If ulti.Length = 2 Then
+                                    If partes.Length = 2 Then
 
-                                        If ulti(0).ToUpper = "ID" Then serie._0_ID = ulti(1)
-                                        If ulti(0).ToUpper = "TITULO" Then serie._1_TITULO = ulti(1)
-                                        If ulti(0).ToUpper = "GENERO" Then serie._2_GENERO = ulti(1)
-                                        If ulti(0).ToUpper = "NOTA" Then serie._3_NOTA = ulti(1)
-                                        If ulti(0).ToUpper = "TEMPORADAS" Then serie._4_TEMPORADAS = ulti(1)
-                                        If ulti(0).ToUpper = "CAPITULOS" Then serie._5_CAPITULOS = ulti(1)
-                                        If ulti(0).ToUpper = "INICIO" Then serie._7_INICIO = ulti(1)
+                                        If partes(0).ToUpper = "ID" Then serie._0_ID = partes(1)
+                                        If partes(0).ToUpper = "TITULO" Then serie._1_TITULO = partes(1)
+                                        If partes(0).ToUpper = "GENERO" Then serie._2_GENERO = partes(1)
+                                        If partes(0).ToUpper = "NOTA" Then serie._3_NOTA = partes(1)
+                                        If partes(0).ToUpper = "TEMPORADAS" Then serie._4_TEMPORADAS = partes(1)
+                                        If partes(0).ToUpper = "CAPITULOS" Then serie._5_CAPITULOS = partes(1)
+                                        If partes(0).ToUpper = "INICIO" Then serie._7_INICIO = partes(1)
 
                                     End If
 

@@ -313,61 +313,61 @@ Partial Public Class main
             ' same defaults.
             defaultConfiguracion()
 
-            Dim dline As String
-            Dim longfile As StreamReader = New StreamReader(f_config, System.Text.Encoding.Default, True)
-            While longfile.EndOfStream = False
+            Dim linea As String
+            Dim lector As StreamReader = New StreamReader(f_config, System.Text.Encoding.Default, True)
+            While lector.EndOfStream = False
                 ' Lines are upper-cased before parsing, so keys match regardless of case. A line
                 ' counts only if it splits into exactly two parts on "=", so "AUTOLOAD=1=0" or a
                 ' line with no "=" is skipped.
-                dline = longfile.ReadLine.ToUpper()
+                linea = lector.ReadLine.ToUpper()
 
-                Dim svr() As String = dline.Split("="c)
-                If svr.Length = 2 Then
+                Dim partes() As String = linea.Split("="c)
+                If partes.Length = 2 Then
 
-                    If svr(0) = "AUTOLOAD" Then
+                    If partes(0) = "AUTOLOAD" Then
                         ' Only the exact text "1" turns an option on. Any other value, including "
                         ' 1" with a space, turns it off.
-                        If svr(1) = "1" Then
+                        If partes(1) = "1" Then
                             panelCFG.OPTION_AUTOLOAD_FIRSTSHOW.Checked = True
                         Else
                             panelCFG.OPTION_AUTOLOAD_FIRSTSHOW.Checked = False
                         End If
                     End If
 
-                    If svr(0) = "DOWNLOAD_ACTORS" Then
-                        If svr(1) = "1" Then
+                    If partes(0) = "DOWNLOAD_ACTORS" Then
+                        If partes(1) = "1" Then
                             panelCFG.OPTION_DOWNLOAD_ACTORS.Checked = True
                         Else
                             panelCFG.OPTION_DOWNLOAD_ACTORS.Checked = False
                         End If
                     End If
 
-                    If svr(0) = "DOWNLOAD_BANNERS" Then
-                        If svr(1) = "1" Then
+                    If partes(0) = "DOWNLOAD_BANNERS" Then
+                        If partes(1) = "1" Then
                             panelCFG.OPTION_DOWNLOAD_BANNERS.Checked = True
                         Else
                             panelCFG.OPTION_DOWNLOAD_BANNERS.Checked = False
                         End If
                     End If
 
-                    If svr(0) = "DOWNLOAD_FANART" Then
-                        If svr(1) = "1" Then
+                    If partes(0) = "DOWNLOAD_FANART" Then
+                        If partes(1) = "1" Then
                             panelCFG.OPTION_DOWNLOAD_FANART.Checked = True
                         Else
                             panelCFG.OPTION_DOWNLOAD_FANART.Checked = False
                         End If
                     End If
 
-                    If svr(0) = "DOWNLOAD_POSTERS" Then
-                        If svr(1) = "1" Then
+                    If partes(0) = "DOWNLOAD_POSTERS" Then
+                        If partes(1) = "1" Then
                             panelCFG.OPTION_DOWNLOAD_POSTERS.Checked = True
                         Else
                             panelCFG.OPTION_DOWNLOAD_POSTERS.Checked = False
                         End If
                     End If
 
-                    If svr(0) = "AUTOUPDATE" Then
-                        If svr(1) = "1" Then
+                    If partes(0) = "AUTOUPDATE" Then
+                        If partes(1) = "1" Then
                             panelCFG.OPTION_AUTOUPDATE.Checked = True
                         Else
                             panelCFG.OPTION_AUTOUPDATE.Checked = False
@@ -375,7 +375,7 @@ Partial Public Class main
                     End If
                 End If
             End While
-            longfile.Close()
+            lector.Close()
 
             Dim da As Boolean = panelCFG.OPTION_DOWNLOAD_ACTORS.Checked
             Dim db As Boolean = panelCFG.OPTION_DOWNLOAD_BANNERS.Checked

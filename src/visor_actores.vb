@@ -183,9 +183,9 @@ Partial Public Class visor_actores
                 For Each serie_dir As DirectoryInfo In dsers
 
                     Dim CARPETA_POSTERS As String = serie_dir.FullName & "\posters\"
-                    Dim serie_NAME_B As String = Path.GetFileName(serie_dir.FullName).ToLower
+                    Dim nombre_carpeta As String = Path.GetFileName(serie_dir.FullName).ToLower
 
-                    If My.Computer.FileSystem.DirectoryExists(CARPETA_POSTERS) And serie_NAME_B.Contains(nombre_serie) Then
+                    If My.Computer.FileSystem.DirectoryExists(CARPETA_POSTERS) And nombre_carpeta.Contains(nombre_serie) Then
 
                         Dim infoReader_2 As New System.IO.DirectoryInfo(CARPETA_POSTERS)
                         Dim listaArch_2 As IO.FileInfo() = infoReader_2.GetFiles("*.jpg", SearchOption.TopDirectoryOnly)
@@ -350,15 +350,15 @@ Partial Public Class visor_actores
                     Dim partes() As String = linea.Split("·")
                     Dim name_pelicula As String = "", path_imagen As String = ""
 
-                    For Each newP As String In partes
+                    For Each parte As String In partes
                         ' A part such as "/movie/603-the-matrix" becomes "603-the-matrix".
                         ' Everything before the first dash is then dropped and the rest is joined
                         ' with spaces, giving "the matrix". A slug with no dash keeps its leading
                         ' part.
                         If name_pelicula = "" Then
-                            If newP.Contains("/movie/") Then
-                                newP = newP.Replace("/movie/", "")
-                                name_pelicula = newP
+                            If parte.Contains("/movie/") Then
+                                parte = parte.Replace("/movie/", "")
+                                name_pelicula = parte
                             End If
                             If name_pelicula.Contains("-") Then
                                 Dim newNames() As String = name_pelicula.Split("-")
@@ -376,7 +376,7 @@ Partial Public Class visor_actores
                             End If
                         End If
 
-                        If newP.StartsWith("http://") And newP.Contains(".jpg") Then
+                        If parte.StartsWith("http://") And parte.Contains(".jpg") Then
                             ' Messages are pumped on every fifth line while downloading.
                             If contador_real Mod 5 = 0 Then Application.DoEvents()
 
@@ -384,7 +384,7 @@ Partial Public Class visor_actores
                             If Not name_pelicula = "" Then
                                 path_final = getDirActorKnown(nombre_actor) & (name_pelicula) & ".jpg"
                             Else
-                                path_final = getDirActorKnown(nombre_actor) & Path.GetFileName(newP)
+                                path_final = getDirActorKnown(nombre_actor) & Path.GetFileName(parte)
                             End If
 
                             ' The name is reset after each image so the next poster on the line
@@ -398,7 +398,7 @@ Partial Public Class visor_actores
                                 ' Existing files are overwritten, and each download is limited by
                                 ' MaxTimeDescarga. A failed poster is skipped, not the rest.
                                 Try
-                                    My.Computer.Network.DownloadFile(newP, path_final, "", "", False, MaxTimeDescarga, True)
+                                    My.Computer.Network.DownloadFile(parte, path_final, "", "", False, MaxTimeDescarga, True)
                                 Catch ex As Exception
                                 End Try
                             End If
