@@ -158,8 +158,8 @@ Partial Public Class main
         Dim td As New t_datos
         Dim id As String = ""
 
-        Dim enlace As String = getSource(enlace_busqueda).Replace("""", "'")
-        Dim enlaceori As String = enlace
+        Dim pagina As String = getSource(enlace_busqueda).Replace("""", "'")
+        Dim contenido As String = pagina
         td._1_TITULO = titulo_busqueda
         td._2_GENERO = genero_busqueda
         td._0_ENLACE = enlace_busqueda
@@ -189,7 +189,7 @@ Partial Public Class main
         '///////////////////////////////////////////////////////////
         'Comprobamos que la serie contenga la información buscada
         '///////////////////////////////////////////////////////////
-        If id <> "" And enlaceori.Contains("<div id='content'>") Then
+        If id <> "" And contenido.Contains("<div id='content'>") Then
 
             '/////////////////////////////////////////////////////////////
             Try
@@ -197,18 +197,18 @@ Partial Public Class main
                 '/////////////////////////////////////////////////////////
                 'Separar cadena descriptiva principal
                 '/////////////////////////////////////////////////////////
-                enlaceori = enlaceori.Replace("<div id='content'>", "·")
-                enlaceori = enlaceori.Replace("<h1>Information</h1>", "·")
+                contenido = contenido.Replace("<div id='content'>", "·")
+                contenido = contenido.Replace("<h1>Information</h1>", "·")
                 ' All three markers become the split mark, so cad(1) runs from the content div to
                 ' the Information header, cad(2) from there to the Season Number cell, and cad(3)
                 ' is the rest. cad.Length > 3 holds only when all three were found, and only if
                 ' the page has no middle dot of its own.
-                enlaceori = enlaceori.Replace("<td>Season Number:</td>", "·")
+                contenido = contenido.Replace("<td>Season Number:</td>", "·")
 
                 '/////////////////////////////////////////////////////////
                 'Aqui empieza esto a enredarse bastante, evitemos errores
                 '/////////////////////////////////////////////////////////
-                Dim cad() As String = enlaceori.Split("·"c)
+                Dim cad() As String = contenido.Split("·"c)
                 If cad.Length > 3 Then
 
                     ' These RichTextBoxes are never shown; they are only used to split text into
@@ -295,7 +295,7 @@ Partial Public Class main
                     'Guardar Banner Grande
                     '/////////////////////////////////////////////////////////
                     Dim pasoch As New Windows.Forms.RichTextBox
-                    pasoch.Text = enlace.Replace("""", "'")
+                    pasoch.Text = pagina.Replace("""", "'")
                     ' Only the first line carrying a background image is used; the loop stops
                     ' there even when it is not a .jpg.
                     For Each base In pasoch.Lines
