@@ -174,10 +174,21 @@ Public Module Ayuda
     ''' and while it loads (the licence is accepted, the splash is let through).
     ''' </summary>
     Public Function AbrirPrograma(ByVal guion As Guion) As main
-        Dim m As New main
+        Dim m As main = NuevoMain()
         m.Show()
         Esperar(Function() m.PROGRAMA_CARGA_INICIAL)
         Return m
+    End Function
+
+    ''' <summary>
+    ''' A main window, built once the windows left to the collector are finalized: Mono's
+    ''' engine-less WebBrowser, when finalized, unloads every browser not yet shown, and a main
+    ''' window built meanwhile fails as it hides its own.
+    ''' </summary>
+    Public Function NuevoMain() As main
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Return New main
     End Function
 
     ''' <summary>Closes the main window without the exit path, which ends the whole program.</summary>
@@ -261,9 +272,8 @@ Public Class Guion
     End Sub
 
     ''' <summary>
-    ''' Also disposes the closed windows it answered, which the program leaves to the collector: Mono's
-    ''' engine-less WebBrowser, when finalized, unloads every browser not yet shown, and a main window
-    ''' built meanwhile then fails as it hides its own. Here no window is being built.
+    ''' Also disposes the closed windows it answered, which the program leaves to the collector, so
+    ''' their WebBrowsers unload here, where no window is being built (see NuevoMain).
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         reloj.Stop()

@@ -239,7 +239,7 @@ Public Class Coleccion
 
     <Fact>
     Public Sub ReglasDeLosLectoresDePaginas()
-        Dim m As New main
+        Dim m As main = NuevoMain()
         Dim td As general.t_datos = m.getDatos("Desert Kings", "Western, Action", "http://thetvdb.com/index.php?tab=series&id=80104&lid=7")
         Assert.Equal({"0080104", "1998.01.08", "004", "Western Action"}, {td._0_ID, td._7_INICIO, td._4_TEMPORADAS, td._2_GENERO})
         Assert.Equal({"http://thetvdb.com/banners/graphical/80104-g1.jpg", "http://thetvdb.com/banners/graphical/80104-g2.jpg"}, td._BANNERS.Cast(Of String).ToArray())

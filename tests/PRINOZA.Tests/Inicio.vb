@@ -44,7 +44,7 @@ Public Class Inicio
 
         If File.Exists(general.f_licencia) Then File.Delete(general.f_licencia)
         Using g As New Guion(Function(f) TypeOf f Is license AndAlso Guion.Pulsa(CType(f, license).btn2))
-            Dim m As New main
+            Dim m As main = NuevoMain()
             Assert.False(m.LICENCIA_ACEPTADA)
             Assert.False(File.Exists(general.f_licencia))
             Assert.DoesNotContain("logo", g.Ventanas)
