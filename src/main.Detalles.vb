@@ -299,7 +299,10 @@ Partial Public Class main
         colorear_paneles_carga()
         Try
             If TBC2.SelectedIndex = tpSYNOPSIS_index Then
+                ' The loaded show's row is marked, but ROWSERIE keeps the row the user chose last.
+                Dim fila_elegida As Integer = ROWSERIE
                 marcarTitulo(CURRENT_SHOW)
+                ROWSERIE = fila_elegida
             End If
 
             If TBC2.SelectedIndex = tpCHAPTERS_index Then
