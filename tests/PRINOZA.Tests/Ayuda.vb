@@ -58,6 +58,14 @@ Public Module Ayuda
         GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
     End Sub
 
+    ''' <summary>Clicks a row of a grid as the mouse does: pressed, released and clicked on it.</summary>
+    Public Sub ClicEnFila(ByVal lista As DataGridView, ByVal fila As Integer)
+        Dim celda As Drawing.Rectangle = lista.GetCellDisplayRectangle(0, fila, True)
+        For Each evento As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(Control).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0)})
+        Next
+    End Sub
+
     ''' <summary>
     ''' The search window as a user fills it: language, term, Search; then a double click on the
     ''' result in the given row. With no such row it is closed after the search.

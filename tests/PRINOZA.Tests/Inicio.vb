@@ -1,6 +1,4 @@
 ' Start of the program: licence agreement, splash, main window and the parts joined to the start.
-Imports System.Reflection
-
 <Collection("Programa")>
 Public Class Inicio
     Public Sub New()
@@ -30,11 +28,7 @@ Public Class Inicio
             Dim m As main = AbrirPrograma(g)
             Assert.Equal("logo", g.Ventanas(0))
             m.TBC2.SelectedIndex = m.tpPOSTERS_index
-            ' The mouse pressed, released and clicked on the second row.
-            Dim celda As Drawing.Rectangle = m.lista_series.GetCellDisplayRectangle(m.ctitulo.Index, 1, True)
-            For Each evento As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
-                GetType(Control).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.lista_series, {New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0)})
-            Next
+            ClicEnFila(m.lista_series, 1)
             Assert.Equal("Zeta Show", m.noPoster.Text)
             Pulsar(m.btnLoadSerie)
             Assert.Contains("Zeta Show", m.HEADER_SHOW.Text)
